@@ -1,0 +1,57 @@
+Partial Class CameraSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxHiddenBroadcastingWideHigh As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenCloseFar As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenCloseNear As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenCloseHigh As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenCloseModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenCloseAngle As System.Windows.Forms.TextBox
+    Friend WithEvents ListBoxPES2013HiddenClose As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBoxPES2013HiddenClose As System.Windows.Forms.CheckBox
+    Friend WithEvents ListBoxPES2013HiddenBroadcastingWide As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBoxPES2013HiddenBroadcastingWide As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxHiddenBroadcastingWideModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenBroadcastingWideAngle As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPES2013HiddenBroadcastingClose As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxHiddenBroadcastingCloseModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenBroadcastingCloseAngle As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPES2013HiddenBroadcastingLong As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxHiddenBroadcastingLongModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenBroadcastingLongAngle As System.Windows.Forms.TextBox
+    Friend WithEvents ListBoxPES2013HiddenBroadcastingLong As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxPES2013HiddenBroadcastingClose As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBoxPES2013HiddenFront As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxHiddenFrontModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenFrontAngle As System.Windows.Forms.TextBox
+    Friend WithEvents ListBoxPES2013HiddenFront As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBoxPES2013HiddenVerticalFar As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxHiddenVerticalFarModulator As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHiddenVerticalFarAngle As System.Windows.Forms.TextBox
+    Friend WithEvents ListBoxPES2013HiddenVerticalFar As System.Windows.Forms.ListBox
+    Friend WithEvents TrackBarHigh As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarModulator As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarAngle As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarFar As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarNear As System.Windows.Forms.TrackBar
+    Friend WithEvents LabelOffsideReplay As System.Windows.Forms.Label
+    Friend WithEvents LabelFoulReplay As System.Windows.Forms.Label
+    Friend WithEvents LabelGoalReplay As System.Windows.Forms.Label
+    Friend WithEvents LabelReplayShot As System.Windows.Forms.Label
+    Friend WithEvents LabelBlur As System.Windows.Forms.Label
+    Friend WithEvents ToolStripOpenReloaded1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSaveSkidrow1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBoxEXE100cracked1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripMenuItemOpen110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSave110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemRELOADED11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemSAVE11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpen120 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSave120 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemRELOADED12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemSave12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemOpen130 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemSave130 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemRELOADED13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RELOADEDToolStripMenuItemSave13 As System.Windows.Forms.ToolStripMenuItem
+End Class
