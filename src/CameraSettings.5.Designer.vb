@@ -54,4 +54,5 @@ Partial Class CameraSettings
     Friend WithEvents ToolStripMenuItemSave130 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RELOADEDToolStripMenuItemRELOADED13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RELOADEDToolStripMenuItemSave13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonSaveFullEdit As System.Windows.Forms.Button
 End Class

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class CameraSettings
     Inherits System.Windows.Forms.Form
 
@@ -256,6 +257,7 @@ Partial Class CameraSettings
         Me.TextBoxSYSVertical = New System.Windows.Forms.TextBox()
         Me.TextBoxSYSPlayer = New System.Windows.Forms.TextBox()
         Me.TextBoxSYSBlimp = New System.Windows.Forms.TextBox()
+        Me.ButtonSaveFullEdit = New System.Windows.Forms.Button()
         Me.StatusStrip1.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
         Me.GroupBoxCameraTye.SuspendLayout()
@@ -2383,11 +2385,20 @@ Partial Class CameraSettings
         Me.TextBoxSYSBlimp.TabIndex = 387
         Me.TextBoxSYSBlimp.Text = "7"
         '
+        'ButtonSaveFullEdit
+        '
+        Me.ButtonSaveFullEdit.Enabled = False
+        Me.ButtonSaveFullEdit.Location = New System.Drawing.Point(404, 266)
+        Me.ButtonSaveFullEdit.Name = "ButtonSaveFullEdit"
+        Me.ButtonSaveFullEdit.Size = New System.Drawing.Size(34, 21)
+        Me.ButtonSaveFullEdit.TabIndex = 388
+        '
         'CameraSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(366, 618)
+        Me.Controls.Add(Me.ButtonSaveFullEdit)
         Me.Controls.Add(Me.TextBoxSYSBlimp)
         Me.Controls.Add(Me.TextBoxSYSPlayer)
         Me.Controls.Add(Me.TextBoxSYSVertical)

@@ -25,7 +25,7 @@ Partial Public Class CameraSettings
         System.Windows.Forms.Application.Exit()
     End Sub
 
-    Private Sub CameraSettings_Load(sender As Object, e As EventArgs)
+    Private Sub CameraSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Removes the second tab page. The pages after it move down one index.
         TabControl1.Controls.Remove(TabControl1.TabPages(1))
