@@ -549,7 +549,6 @@ Partial Class CameraSettings
         'ToolsToolStripMenuItem
         '
         Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestorePES2012CameraToolStripMenuItem, Me.BackupPES2012exeToolStripMenuItem})
-        Me.ToolsToolStripMenuItem.Enabled = False
         Me.ToolsToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolsToolStripMenuItem.Image = CType(resources.GetObject("ToolsToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"

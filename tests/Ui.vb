@@ -81,6 +81,17 @@ Module Ui
         Assert.Empty(pending)
     End Sub
 
+    ''' <summary>Chooses the camera type, sets the number boxes given and presses accept.</summary>
+    Sub Edit(form As CameraSettings, type As Integer, height As Decimal?, near As Decimal?, far As Decimal?, angle As Decimal?, modulator As Decimal?)
+        form.ComboBoxCamera.SelectedIndex = type
+        If height.HasValue Then form.NumericUpDownHeight.Value = height.Value
+        If near.HasValue Then form.NumericUpDownNearSide.Value = near.Value
+        If far.HasValue Then form.NumericUpDownFarSide.Value = far.Value
+        If angle.HasValue Then form.NumericUpDownCameraAngel.Value = angle.Value
+        If modulator.HasValue Then form.NumericUpDownCameraModulator.Value = modulator.Value
+        Answering(Sub() form.ButtonAccept.PerformClick(), Confirm("Camera Settings changed..."))
+    End Sub
+
     ''' <summary>Answers a file dialog with OK for the full path.</summary>
     Function Pick(file As String) As Action(Of Form)
         Return Sub(form) Press(form, "openSaveButton", file)
