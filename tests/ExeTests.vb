@@ -18,10 +18,7 @@ Public MustInherit Class ExeTests
     Const SystemLength As Integer = 196300
 
     Protected Function Open(exe As String, systemAnswer As Action(Of Form)) As CameraSettings
-        Ui.Reset()
-        Dim form = Ui.Main()
-        Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Pick(exe), systemAnswer)
-        Return form
+        Return Ui.Open(AddressOf OpenEntry, exe, systemAnswer)
     End Function
 
     <Fact>

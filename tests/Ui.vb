@@ -33,6 +33,17 @@ Module Ui
         Forms.CameraSettings = Nothing
     End Sub
 
+    ''' <summary>
+    ''' Starts a new main window and opens the exe through the entry; the system.bin dialog that
+    ''' follows gets the answer given.
+    ''' </summary>
+    Function Open(entry As Func(Of CameraSettings, ToolStripMenuItem), exe As String, systemAnswer As Action(Of Form)) As CameraSettings
+        Reset()
+        Dim form = Main()
+        Answering(Sub() entry(form).PerformClick(), Pick(exe), systemAnswer)
+        Return form
+    End Function
+
     ''' <summary>The temp copy of system.bin that the open handlers write.</summary>
     Function TempSystemCopy() As String
         Return Application.StartupPath & "/data/temp/system.bin.bak"
@@ -47,17 +58,27 @@ Module Ui
 
     ''' <summary>
     ''' Runs the action. Each modal dialog that it opens gets the next answer, in order; a dialog
-    ''' left without an answer is closed and fails the run, and so does an answer left unused.
+    ''' left without an answer, or still open 5 s after its answer, is closed and fails the run,
+    ''' and so does an answer left unused.
     ''' </summary>
     Sub Answering(action As Action, ParamArray answers As Action(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(answers)
-        Dim seen As New HashSet(Of Form)
+        Dim ticksOpen As New Dictionary(Of Form, Integer)
         Dim faults As New List(Of String)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                If dialog Is Nothing OrElse Not seen.Add(dialog) Then Return
+                If dialog Is Nothing Then Return
+                If ticksOpen.ContainsKey(dialog) Then
+                    ticksOpen(dialog) += 1
+                    If ticksOpen(dialog) = 50 Then
+                        faults.Add("dialog stayed open: " & dialog.Text)
+                        dialog.BeginInvoke(CType(Sub() dialog.Close(), MethodInvoker))
+                    End If
+                    Return
+                End If
+                ticksOpen(dialog) = 0
                 Dim answer = If(pending.Count > 0, pending.Dequeue(), Nothing)
                 ' Mono does not re-enter a busy Tick, so the answer runs after Tick returns.
                 dialog.BeginInvoke(CType(
