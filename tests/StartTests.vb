@@ -24,4 +24,12 @@ Public Class StartTests
 
         Assert.Equal("Camera Settings; Camera Type: Mid Range 10/9/9; save False False; tools False False", state)
     End Sub
+
+    <Fact>
+    Sub CloseEndsTheProgram()
+        Ui.Reset()
+        Ui.Main().CloseToolStripMenuItem.PerformClick()
+
+        Assert.Empty(Application.OpenForms)
+    End Sub
 End Class

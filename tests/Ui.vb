@@ -28,9 +28,13 @@ Module Ui
         Return Forms.CameraSettings
     End Function
 
-    ''' <summary>Disposes the main window, so that the next call to Main starts a new one.</summary>
+    ''' <summary>
+    ''' Disposes the main window, so that the next call to Main starts a new one, and takes the
+    ''' quit message that an Application.Exit outside a message loop leaves behind.
+    ''' </summary>
     Sub Reset()
         Forms.CameraSettings = Nothing
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
