@@ -53,11 +53,11 @@ Module Ui
         Return Application.StartupPath & "/data/temp/system.bin.bak"
     End Function
 
-    ''' <summary>A new empty folder for one test's files.</summary>
+    ''' <summary>A new empty folder for one test's files; earlier tests' folders are removed.</summary>
     Function NewFolder() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "camera-tests", Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
+        Dim root = Path.Combine(Path.GetTempPath(), "camera-tests")
+        If Directory.Exists(root) Then Directory.Delete(root, True)
+        Return Directory.CreateDirectory(Path.Combine(root, Guid.NewGuid().ToString("N"))).FullName
     End Function
 
     ''' <summary>
