@@ -6,17 +6,13 @@ Imports PES2014CameraSettings
 ''' </summary>
 Public Class DialogTests
 
-    Private Function Table(list As ListBox) As Byte()
-        Return list.Items.Cast(Of Object).Select(Function(item) CByte(item)).ToArray()
-    End Function
-
     <Fact>
     Sub Pes2010ImportWritesTheTickedTablesAtTheOpenedVersionsOffsetsAndEnds()
         Dim exe = Files.MakeExe(Ui.NewFolder(), 29386276, {})
         Dim form = Ui.Open(Function(f) f.ToolStripOpen100Original, exe, Ui.Cancel())
         Dim expected = File.ReadAllBytes(exe)
-        Table(form.ListBoxPES10Close).CopyTo(expected, 17582607)
-        Table(form.ListBoxPES10Player).CopyTo(expected, 17583291)
+        Files.Table(form.ListBoxPES10Close).CopyTo(expected, 17582607)
+        Files.Table(form.ListBoxPES10Player).CopyTo(expected, 17583291)
 
         Ui.Answering(Sub() form.CheckBoximportPES10.Checked = True,
                      Sub(dialog)
@@ -36,7 +32,7 @@ Public Class DialogTests
         Dim exe = Files.MakeExe(Ui.NewFolder(), &H1C05A24, {})
         Dim form = Ui.Open(Function(f) f.RELOADEDToolStripMenuItemRELOADED11, exe, Ui.Cancel())
         Dim expected = File.ReadAllBytes(exe)
-        Table(form.ListBoxPES11Wide).CopyTo(expected, 17710783)
+        Files.Table(form.ListBoxPES11Wide).CopyTo(expected, 17710783)
 
         Ui.Answering(Sub() form.CheckBoximportPES11.Checked = True,
                      Sub(dialog)
@@ -55,7 +51,7 @@ Public Class DialogTests
         Dim form = Ui.Main()
         Dim hidden = {form.ListBoxPES2013HiddenClose, form.ListBoxPES2013HiddenBroadcastingWide, form.ListBoxPES2013HiddenBroadcastingLong,
                       form.ListBoxPES2013HiddenBroadcastingClose, form.ListBoxPES2013HiddenFront, form.ListBoxPES2013HiddenVerticalFar}
-        Dim before = hidden.Select(Function(list) String.Join(",", Table(list))).ToArray()
+        Dim before = hidden.Select(Function(list) String.Join(",", Files.Table(list))).ToArray()
         Dim label As String = Nothing
 
         Ui.Answering(Sub() form.CheckBoxHiddenCameras.Checked = True,
@@ -67,7 +63,7 @@ Public Class DialogTests
                      Sub(dialog) CType(dialog, pes2013_hidden_cameras).ButtonClose.PerformClick())
 
         Assert.Equal("Camera Type: Mid Range", label)
-        Assert.Equal(before, hidden.Select(Function(list) String.Join(",", Table(list))).ToArray())
+        Assert.Equal(before, hidden.Select(Function(list) String.Join(",", Files.Table(list))).ToArray())
         Assert.False(form.CheckBoxPES2013HiddenClose.Checked)
     End Sub
 

@@ -45,6 +45,11 @@ Module Files
         Return file
     End Function
 
+    ''' <summary>The items of a camera table list as the bytes that the program writes.</summary>
+    Function Table(list As ListBox) As Byte()
+        Return list.Items.Cast(Of Object).Select(Function(item) CByte(item)).ToArray()
+    End Function
+
     ''' <summary>The first index at which the two arrays differ, or -1.</summary>
     Function FirstDifference(expected As Byte(), actual As Byte()) As Integer
         For i = 0 To Math.Min(expected.Length, actual.Length) - 1

@@ -16,7 +16,7 @@ Public Class ToolsTests
         Dim exe = MakeExe(Ui.NewFolder())
         Dim form = OpenOriginal(exe)
         Dim expected = File.ReadAllBytes(exe)
-        Dim table = form.ListBoxPES12OriginalCameras.Items.Cast(Of Object).Select(Function(item) CByte(item)).ToArray()
+        Dim table = Files.Table(form.ListBoxPES12OriginalCameras)
         table.CopyTo(expected, 17582226)
 
         Ui.Answering(Sub() form.RestorePES2012CameraToolStripMenuItem.PerformClick(), Ui.Confirm("PES 2013 Cameras restored..."))
