@@ -11,7 +11,7 @@ Partial Public Class CameraSettings
     ''' TextBoxPfad. FileMode.Open needs the file to exist and opens it read/write, so only the
     ''' targeted bytes change and the file is neither shifted nor truncated.
     ''' </summary>
-    Private Sub SaveEXECrackedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveEXECrackedToolStripMenuItem.Click
+    Private Sub SaveEXECrackedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
         ' Each camera record is laid out the same way: height at the base, near at base+8, far at
         ' base+13, angle at base+24. For example, the long camera at 17890314 gives near 17890322,
@@ -557,7 +557,6 @@ Partial Public Class CameraSettings
                 reader2.Close()
             End If
 
-        End If
 
         'Menü anpassen
         Me.CheckBoxEXE100org.Checked = True
@@ -582,6 +581,7 @@ Partial Public Class CameraSettings
         ' ListBoxBlurAUS must hold at least one item, or setting index 0 throws.
         Me.ListBoxBlurAUS.SelectedIndex = 0
         Me.lblLoadGame.Text = "pes2014 EXE loaded ..."
+        End If
     End Sub
 
     Private Sub ToolStripOpenReloaded1_Click_1(sender As Object, e As EventArgs) Handles ToolStripOpenReloaded1.Click

@@ -591,10 +591,7 @@ Partial Public Class CameraSettings
 
             End If
 
-        End If
 
-        ' Everything from here on runs whether or not a program file was picked, so a cancelled
-        ' dialog still switches the form into the loaded state.
         CheckBoxEXE110cracked.Checked = True
 
         '   Disable / Enable Buttons and Menus
@@ -628,6 +625,7 @@ Partial Public Class CameraSettings
         ListBoxBlurAUS.SelectedIndex = 0
 
         lblLoadGame.Text = "pes2014 EXE (RELOADED Version) loaded ..."
+        End If
 
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public MustInherit Class ExeTests
     Protected MustOverride Function SaveEntry(form As CameraSettings) As ToolStripMenuItem
     Protected MustOverride Function VersionBox(form As CameraSettings) As CheckBox
 
-    Const SystemLength As Integer = 196300
+    Protected Const SystemLength As Integer = 196300
 
     Protected Function Open(exe As String, systemAnswer As Action(Of Form)) As CameraSettings
         Return Ui.Open(AddressOf OpenEntry, exe, systemAnswer)
@@ -66,6 +66,18 @@ Public MustInherit Class ExeTests
         plainExpected(196274) = 6
         Assert.Equal(-1, Files.FirstDifference(plainExpected, BinFile.decryptFile(File.ReadAllBytes(system))))
         Assert.False(File.Exists(Ui.TempSystemCopy()))
+    End Sub
+
+    <Fact>
+    Sub CancellingTheExeDialogChangesNothing()
+        Ui.Reset()
+        Dim form = Ui.Main()
+
+        Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Cancel())
+
+        Assert.True(form.OpenEXEOriginalToolStripMenuItem.Enabled AndAlso form.OpenEXECrackedToolStripMenuItem.Enabled)
+        Assert.False(form.SaveEXEOriginalToolStripMenuItem.Enabled OrElse form.SaveEXECrackedToolStripMenuItem.Enabled)
+        Assert.Equal("...", form.lblLoadGame.Text)
     End Sub
 End Class
 
@@ -130,4 +142,17 @@ Public Class ReloadedExeTests
     Protected Overrides Function VersionBox(form As CameraSettings) As CheckBox
         Return form.CheckBoxEXE110cracked
     End Function
+
+    <Fact>
+    Sub ClickingTheSaveMenuItselfWritesNothing()
+        Dim folder = Ui.NewFolder()
+        Dim exe = Files.MakeExe(folder, ExeLength, Bases)
+        Dim bytes = File.ReadAllBytes(exe)
+        Dim form = Open(exe, Ui.Pick(Files.MakeSystem(folder, SystemLength)))
+
+        Ui.Answering(Sub() form.SaveEXECrackedToolStripMenuItem.PerformClick())
+
+        Assert.Equal(-1, Files.FirstDifference(bytes, File.ReadAllBytes(exe)))
+        Assert.True(form.Visible)
+    End Sub
 End Class
