@@ -12,148 +12,150 @@ Partial Public Class CameraSettings
     ''' targeted bytes change and the file is neither shifted nor truncated.
     ''' </summary>
     Private Sub SaveEXECrackedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-        ' Each camera record is laid out the same way: height at the base, near at base+8, far at
-        ' base+13, angle at base+24. For example, the long camera at 17890314 gives near 17890322,
-        ' far 17890327 and angle 17890338. The records here start 76 bytes apart: 17890314,
-        ' 17890390, 17890466, 17890542.
-        writer.BaseStream.Position = 17890390
-        ' The Text-to-Byte assignment relies on implicit conversion. The text must be a number
-        ' from 0 to 255. "300" overflows, and empty or non-numeric text throws. Bytes written
-        ' before a failing field stay in the file.
-        Dim heightNormalWide As Byte = Me.TextBoxNormalWideHeight.Text
-        writer.Write(heightNormalWide)
-        writer.BaseStream.Position = 17890398
-        Dim nearNormalWide As Byte = Me.TextBoxNormalwideNear.Text
-        writer.Write(nearNormalWide)
-        writer.BaseStream.Position = 17890403
-        Dim farNormalWide As Byte = Me.TextBoxNormalWideFar.Text
-        writer.Write(farNormalWide)
+        Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+            ' Each camera record is laid out the same way: height at the base, near at base+8, far at
+            ' base+13, angle at base+24. For example, the long camera at 17890314 gives near 17890322,
+            ' far 17890327 and angle 17890338. The records here start 76 bytes apart: 17890314,
+            ' 17890390, 17890466, 17890542.
+            writer.BaseStream.Position = 17890390
+            ' The Text-to-Byte assignment relies on implicit conversion. The text must be a number
+            ' from 0 to 255. "300" overflows, and empty or non-numeric text throws. Bytes written
+            ' before a failing field stay in the file.
+            Dim heightNormalWide As Byte = Me.TextBoxNormalWideHeight.Text
+            writer.Write(heightNormalWide)
+            writer.BaseStream.Position = 17890398
+            Dim nearNormalWide As Byte = Me.TextBoxNormalwideNear.Text
+            writer.Write(nearNormalWide)
+            writer.BaseStream.Position = 17890403
+            Dim farNormalWide As Byte = Me.TextBoxNormalWideFar.Text
+            writer.Write(farNormalWide)
 
-        writer.BaseStream.Position = 17890542
-        Dim heightNormalBlimp As Byte = Me.TextBoxNormalBlimpHeight.Text
-        writer.Write(heightNormalBlimp)
-        writer.BaseStream.Position = 17890550
-        Dim nearNormalBlimp As Byte = Me.TextBoxNormalBlimpNear.Text
-        writer.Write(nearNormalBlimp)
-        writer.BaseStream.Position = 17890555
-        Dim farNormalBlimp As Byte = Me.TextBoxNormalBlimpFar.Text
-        writer.Write(farNormalBlimp)
+            writer.BaseStream.Position = 17890542
+            Dim heightNormalBlimp As Byte = Me.TextBoxNormalBlimpHeight.Text
+            writer.Write(heightNormalBlimp)
+            writer.BaseStream.Position = 17890550
+            Dim nearNormalBlimp As Byte = Me.TextBoxNormalBlimpNear.Text
+            writer.Write(nearNormalBlimp)
+            writer.BaseStream.Position = 17890555
+            Dim farNormalBlimp As Byte = Me.TextBoxNormalBlimpFar.Text
+            writer.Write(farNormalBlimp)
 
-        writer.BaseStream.Position = 17890466
-        Dim heightNormalSide As Byte = Me.TextBoxPitchHeight.Text
-        writer.Write(heightNormalSide)
-        writer.BaseStream.Position = 17890474
-        Dim nearNormalSide As Byte = Me.TextBoxPitchNear.Text
-        writer.Write(nearNormalSide)
-        writer.BaseStream.Position = 17890479
-        Dim farNormalSide As Byte = Me.TextBoxPitchFar.Text
-        writer.Write(farNormalSide)
-
-
-        ' These three records continue the 76-byte stride two steps at a time, giving 152-byte
-        ' gaps: 17890542 + 152 = 17890694, then 17890846 and 17890998.
-        writer.BaseStream.Position = 17890694
-        Dim heightVertWide As Byte = Me.TextBoxVertWideHeight.Text
-        writer.Write(heightVertWide)
-        writer.BaseStream.Position = 17890702
-        Dim nearVertWide As Byte = Me.TextBoxVertWideNear.Text
-        writer.Write(nearVertWide)
-        writer.BaseStream.Position = 17890707
-        Dim farVertWide As Byte = Me.TextBoxVertWideFar.Text
-        writer.Write(farVertWide)
-
-        writer.BaseStream.Position = 17890846
-        Dim heightLiveBroad As Byte = Me.TextBoxLiveBroadHeight.Text
-        writer.Write(heightLiveBroad)
-        writer.BaseStream.Position = 17890854
-        Dim nearLiveBroad As Byte = Me.TextBoxLiveBroadNear.Text
-        writer.Write(nearLiveBroad)
-        writer.BaseStream.Position = 17890859
-        Dim farLiveBroad As Byte = Me.TextBoxLiveBroadFar.Text
-        writer.Write(farLiveBroad)
-
-        writer.BaseStream.Position = 17890998
-        Dim heightMidRange As Byte = Me.TextBoxMidRangeHeight.Text
-        writer.Write(heightMidRange)
-        writer.BaseStream.Position = 17891006
-        Dim nearMidRange As Byte = Me.TextBoxMidRangeNear.Text
-        writer.Write(nearMidRange)
-        writer.BaseStream.Position = 17891011
-        Dim farMidRange As Byte = Me.TextBoxMidRangeFar.Text
-        writer.Write(farMidRange)
-
-        writer.BaseStream.Position = 17890314
-        Dim heightLong As Byte = Me.TextBoxLongHeight.Text
-        writer.Write(heightLong)
-        writer.BaseStream.Position = 17890322
-        Dim nearLong As Byte = Me.TextBoxLongNear.Text
-        writer.Write(nearLong)
-        writer.BaseStream.Position = 17890327
-        Dim farLong As Byte = Me.TextBoxLongFar.Text
-        writer.Write(farLong)
-
-        ' Angles sit 24 bytes after the height byte of their record. Wide is 17890390 + 24 =
-        ' 17890414.
-        writer.BaseStream.Position = 17890414
-        Dim AngleClose As Byte = Me.TextBoxAngleWide.Text
-        writer.Write(AngleClose)
-        writer.BaseStream.Position = 17890566
-        Dim AngleMedium As Byte = Me.TextBoxAngleBlimp.Text
-        writer.Write(AngleMedium)
-        writer.BaseStream.Position = 17890490
-        Dim AngleFar As Byte = Me.TextBoxAnglePitch.Text
-        writer.Write(AngleFar)
-        writer.BaseStream.Position = 17890338
-        Dim AngleLong As Byte = Me.TextBoxAnglelLong.Text
-        writer.Write(AngleLong)
+            writer.BaseStream.Position = 17890466
+            Dim heightNormalSide As Byte = Me.TextBoxPitchHeight.Text
+            writer.Write(heightNormalSide)
+            writer.BaseStream.Position = 17890474
+            Dim nearNormalSide As Byte = Me.TextBoxPitchNear.Text
+            writer.Write(nearNormalSide)
+            writer.BaseStream.Position = 17890479
+            Dim farNormalSide As Byte = Me.TextBoxPitchFar.Text
+            writer.Write(farNormalSide)
 
 
-        writer.BaseStream.Position = 17505274
-        Dim AngleVertiWide As Byte = Me.TextBoxAngleVertiWide.Text
-        writer.Write(AngleVertiWide)
-        writer.BaseStream.Position = 17505274
-        Dim AnglePlayer As Byte = Me.TextBoxAnglePlayer.Text
-        writer.Write(AnglePlayer)
-        writer.BaseStream.Position = 17505274
-        Dim AngleLiveBroad As Byte = Me.TextBoxAngleLiveBroad.Text
-        writer.Write(AngleLiveBroad)
-        writer.BaseStream.Position = 17505274
-        Dim AngleMidRange As Byte = Me.TextBoxAngleMidRange.Text
-        writer.Write(AngleMidRange)
+            ' These three records continue the 76-byte stride two steps at a time, giving 152-byte
+            ' gaps: 17890542 + 152 = 17890694, then 17890846 and 17890998.
+            writer.BaseStream.Position = 17890694
+            Dim heightVertWide As Byte = Me.TextBoxVertWideHeight.Text
+            writer.Write(heightVertWide)
+            writer.BaseStream.Position = 17890702
+            Dim nearVertWide As Byte = Me.TextBoxVertWideNear.Text
+            writer.Write(nearVertWide)
+            writer.BaseStream.Position = 17890707
+            Dim farVertWide As Byte = Me.TextBoxVertWideFar.Text
+            writer.Write(farVertWide)
+
+            writer.BaseStream.Position = 17890846
+            Dim heightLiveBroad As Byte = Me.TextBoxLiveBroadHeight.Text
+            writer.Write(heightLiveBroad)
+            writer.BaseStream.Position = 17890854
+            Dim nearLiveBroad As Byte = Me.TextBoxLiveBroadNear.Text
+            writer.Write(nearLiveBroad)
+            writer.BaseStream.Position = 17890859
+            Dim farLiveBroad As Byte = Me.TextBoxLiveBroadFar.Text
+            writer.Write(farLiveBroad)
+
+            writer.BaseStream.Position = 17890998
+            Dim heightMidRange As Byte = Me.TextBoxMidRangeHeight.Text
+            writer.Write(heightMidRange)
+            writer.BaseStream.Position = 17891006
+            Dim nearMidRange As Byte = Me.TextBoxMidRangeNear.Text
+            writer.Write(nearMidRange)
+            writer.BaseStream.Position = 17891011
+            Dim farMidRange As Byte = Me.TextBoxMidRangeFar.Text
+            writer.Write(farMidRange)
+
+            writer.BaseStream.Position = 17890314
+            Dim heightLong As Byte = Me.TextBoxLongHeight.Text
+            writer.Write(heightLong)
+            writer.BaseStream.Position = 17890322
+            Dim nearLong As Byte = Me.TextBoxLongNear.Text
+            writer.Write(nearLong)
+            writer.BaseStream.Position = 17890327
+            Dim farLong As Byte = Me.TextBoxLongFar.Text
+            writer.Write(farLong)
+
+            ' Angles sit 24 bytes after the height byte of their record. Wide is 17890390 + 24 =
+            ' 17890414.
+            writer.BaseStream.Position = 17890414
+            Dim AngleClose As Byte = Me.TextBoxAngleWide.Text
+            writer.Write(AngleClose)
+            writer.BaseStream.Position = 17890566
+            Dim AngleMedium As Byte = Me.TextBoxAngleBlimp.Text
+            writer.Write(AngleMedium)
+            writer.BaseStream.Position = 17890490
+            Dim AngleFar As Byte = Me.TextBoxAnglePitch.Text
+            writer.Write(AngleFar)
+            writer.BaseStream.Position = 17890338
+            Dim AngleLong As Byte = Me.TextBoxAnglelLong.Text
+            writer.Write(AngleLong)
+
+
+            writer.BaseStream.Position = 17890718
+            Dim AngleVertiWide As Byte = Me.TextBoxAngleVertiWide.Text
+            writer.Write(AngleVertiWide)
+            ' The player's record is not among the heights above; its angle stands apart, with its
+            ' modulator in the byte after it.
+            writer.BaseStream.Position = 17505274
+            Dim AnglePlayer As Byte = Me.TextBoxAnglePlayer.Text
+            writer.Write(AnglePlayer)
+            writer.BaseStream.Position = 17890870
+            Dim AngleLiveBroad As Byte = Me.TextBoxAngleLiveBroad.Text
+            writer.Write(AngleLiveBroad)
+            writer.BaseStream.Position = 17891022
+            Dim AngleMidRange As Byte = Me.TextBoxAngleMidRange.Text
+            writer.Write(AngleMidRange)
 
 
 
-        'Modulator
-        writer.BaseStream.Position = 17890416
-        Dim ModulatorClose As Byte = Me.TextBoxAngleWide.Text
-        writer.Write(ModulatorClose)
-        writer.BaseStream.Position = 17890567
-        Dim ModulatorMedium As Byte = Me.TextBoxAngleBlimp.Text
-        writer.Write(ModulatorMedium)
-        writer.BaseStream.Position = 17890491
-        Dim ModulatorFar As Byte = Me.TextBoxAnglePitch.Text
-        writer.Write(ModulatorFar)
-        writer.BaseStream.Position = 17890339
-        Dim ModulatorLong As Byte = Me.TextBoxAnglelLong.Text
-        writer.Write(ModulatorLong)
+            'Modulator
+            writer.BaseStream.Position = 17890415
+            Dim ModulatorClose As Byte = Me.TextBoxModulatorWide.Text
+            writer.Write(ModulatorClose)
+            writer.BaseStream.Position = 17890567
+            Dim ModulatorMedium As Byte = Me.TextBoxModulatorBlimp.Text
+            writer.Write(ModulatorMedium)
+            writer.BaseStream.Position = 17890491
+            Dim ModulatorFar As Byte = Me.TextBoxModulatorPitch.Text
+            writer.Write(ModulatorFar)
+            writer.BaseStream.Position = 17890339
+            Dim ModulatorLong As Byte = Me.TextBoxModulatorLong.Text
+            writer.Write(ModulatorLong)
 
 
-        writer.BaseStream.Position = 17505274
-        Dim ModulatorVertiWide As Byte = Me.TextBoxAngleVertiWide.Text
-        writer.Write(ModulatorVertiWide)
-        writer.BaseStream.Position = 17505274
-        Dim ModulatorPlayer As Byte = Me.TextBoxAnglePlayer.Text
-        writer.Write(ModulatorPlayer)
-        writer.BaseStream.Position = 17505274
-        Dim ModulatorLiveBroad As Byte = Me.TextBoxAngleLiveBroad.Text
-        writer.Write(ModulatorLiveBroad)
-        writer.BaseStream.Position = 17505274
-        Dim ModulatorMidRange As Byte = Me.TextBoxAngleMidRange.Text
-        writer.Write(ModulatorMidRange)
+            writer.BaseStream.Position = 17890719
+            Dim ModulatorVertiWide As Byte = Me.TextBoxModulatorVertiWide.Text
+            writer.Write(ModulatorVertiWide)
+            writer.BaseStream.Position = 17505275
+            Dim ModulatorPlayer As Byte = Me.TextBoxModulatorPlayer.Text
+            writer.Write(ModulatorPlayer)
+            writer.BaseStream.Position = 17890871
+            Dim ModulatorLiveBroad As Byte = Me.TextBoxModulatorLiveBroad.Text
+            writer.Write(ModulatorLiveBroad)
+            writer.BaseStream.Position = 17891023
+            Dim ModulatorMidRange As Byte = Me.TextBoxModulatorMidRange.Text
+            writer.Write(ModulatorMidRange)
 
 
-        writer.Close()
+        End Using
         MessageBox.Show("Settings saved...", "Done...", MessageBoxButtons.OK)
     End Sub
 
@@ -172,12 +174,13 @@ Partial Public Class CameraSettings
 
         If fd.ShowDialog() = DialogResult.OK Then
 
-            Dim reader As New BinaryReader(fd.OpenFile(), System.Text.Encoding.Default)
+            Using reader As New BinaryReader(fd.OpenFile(), System.Text.Encoding.Default)
 
-            For b As Integer = 0 To 75
-                reader.BaseStream.Position = 17418391 + b * 1
-                ListBoxCameras.Items.Add(reader.ReadByte)
-            Next
+                For b As Integer = 0 To 75
+                    reader.BaseStream.Position = 17418391 + b * 1
+                    ListBoxCameras.Items.Add(reader.ReadByte)
+                Next
+            End Using
 
         End If
     End Sub
@@ -185,7 +188,7 @@ Partial Public Class CameraSettings
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' False overwrites any existing file instead of appending to it. Each byte value goes on
         ' its own line.
-        Using sw As New StreamWriter("c:\Datei.txt", False)
+        Using sw As New StreamWriter(Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "Datei.txt"), False)
             For i As Integer = 0 To ListBoxCameras.Items.Count - 1
                 sw.WriteLine(ListBoxCameras.Items(i).ToString)
             Next
@@ -202,202 +205,202 @@ Partial Public Class CameraSettings
     Private Sub RestorePES2012CameraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestorePES2012CameraToolStripMenuItem.Click
 
         If CheckBoxEXE100org.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl8 As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl8 As Byte
 
-            ' If the list is empty, nothing is written, but the file is still opened and closed.
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ' Selecting item j makes SelectedIndex and Text refer to it. This assumes the list
-                ' box allows only one selection. The inner loop then runs exactly once, for index
-                ' j.
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17582226 + i * 1
-                    ' The item text must convert to a byte value from 0 to 255.
-                    zahl8 = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl8)
+                ' If the list is empty, nothing is written, but the file is still opened and closed.
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ' Selecting item j makes SelectedIndex and Text refer to it. This assumes the list
+                    ' box allows only one selection. The inner loop then runs exactly once, for index
+                    ' j.
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17582226 + i * 1
+                        ' The item text must convert to a byte value from 0 to 255.
+                        zahl8 = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl8)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
 
         'pes2012 100 org
         If CheckBoxEXE110org.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17713626 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17713626 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
         'pes2012 110 org
 
         If CheckBoxEXE120org.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17710554 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17710554 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
         'pes2012 120 org
 
         If CheckBoxEXE130org.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17697938 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17697938 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
         'pes2012 130 org
 
         If CheckBoxEXE140org.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17747114 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17747114 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
         'pes2012 140 org
         '''''' pes2012 cracked 100
         If CheckBoxEXE100cracked1.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    ' The bases for the cracked boxes mostly sit 3072 bytes below a matching
-                    ' original base. For example, 17713626 - 3072 = 17710554 and 17747114 - 3072 =
-                    ' 17744042.
-                    writer.BaseStream.Position = 17579154 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        ' The bases for the cracked boxes mostly sit 3072 bytes below a matching
+                        ' original base. For example, 17713626 - 3072 = 17710554 and 17747114 - 3072 =
+                        ' 17744042.
+                        writer.BaseStream.Position = 17579154 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
 
         'pes2012 100
         If CheckBoxEXE100cracked.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl8 As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl8 As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17582226 + i * 1
-                    zahl8 = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl8)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17582226 + i * 1
+                        zahl8 = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl8)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
 
         'pes2012 110
         If CheckBoxEXE110cracked.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17710554 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17710554 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
         'pes2012 120
         If CheckBoxEXE120cracked.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17707482 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17707482 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
         'pes2012 130
         If CheckBoxEXE130cracked.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17694866 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17694866 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
         'pes2012 140
         If CheckBoxEXE140cracked.Checked = True Then
-            Dim writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            Dim i As Integer
-            Dim zahl As Byte
+            Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                Dim i As Integer
+                Dim zahl As Byte
 
-            For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
-                ListBoxPES12OriginalCameras.SetSelected(j, True)
-                For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
-                    writer.BaseStream.Position = 17744042 + i * 1
-                    zahl = ListBoxPES12OriginalCameras.Text
-                    writer.Write(zahl)
+                For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
+                    ListBoxPES12OriginalCameras.SetSelected(j, True)
+                    For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
+                        writer.BaseStream.Position = 17744042 + i * 1
+                        zahl = ListBoxPES12OriginalCameras.Text
+                        writer.Write(zahl)
+                    Next
                 Next
-            Next
-            writer.Close()
+            End Using
         End If
 
 
@@ -468,68 +471,68 @@ Partial Public Class CameraSettings
             TextBoxPfad.Text = datei
             ' The reader opens the chosen file through the dialog. It is closed before the second
             ' dialog opens.
-            Dim reader As New BinaryReader(fd.OpenFile(), System.Text.Encoding.Default)
+            Using reader As New BinaryReader(fd.OpenFile(), System.Text.Encoding.Default)
 
-            ' Each record here uses the same layout: height at the base, near at base+8, far at
-            ' base+13, angle at base+24, modulator at base+25. For example, 24254074 gives near
-            ' 24254082, far 24254087, angle 24254098 and modulator 24254099.
-            reader.BaseStream.Position = 29386250
-            ' ReadByte yields a Byte, so the text box shows a decimal string from "0" to "255".
-            Me.TextBoxLiveBroadHeight.Text = reader.ReadByte
-            reader.BaseStream.Position = 29386258
-            Me.TextBoxLiveBroadNear.Text = reader.ReadByte
-            reader.BaseStream.Position = 29386263
-            Me.TextBoxLiveBroadFar.Text = reader.ReadByte
+                ' Each record here uses the same layout: height at the base, near at base+8, far at
+                ' base+13, angle at base+24, modulator at base+25. For example, 24254074 gives near
+                ' 24254082, far 24254087, angle 24254098 and modulator 24254099.
+                reader.BaseStream.Position = 29386250
+                ' ReadByte yields a Byte, so the text box shows a decimal string from "0" to "255".
+                Me.TextBoxLiveBroadHeight.Text = reader.ReadByte
+                reader.BaseStream.Position = 29386258
+                Me.TextBoxLiveBroadNear.Text = reader.ReadByte
+                reader.BaseStream.Position = 29386263
+                Me.TextBoxLiveBroadFar.Text = reader.ReadByte
 
-            reader.BaseStream.Position = 24254074
-            Me.TextBoxVertWideHeight.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254082
-            Me.TextBoxVertWideNear.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254087
-            Me.TextBoxVertWideFar.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254074
+                Me.TextBoxVertWideHeight.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254082
+                Me.TextBoxVertWideNear.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254087
+                Me.TextBoxVertWideFar.Text = reader.ReadByte
 
-            ' This record starts 36 bytes after the vertical wide record: 24254074 + 36 =
-            ' 24254110.
-            reader.BaseStream.Position = 24254110
-            Me.TextBoxPlayHeight.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254118
-            Me.TextBoxPlayNear.Text = reader.ReadByte
+                ' This record starts 36 bytes after the vertical wide record: 24254074 + 36 =
+                ' 24254110.
+                reader.BaseStream.Position = 24254110
+                Me.TextBoxPlayHeight.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254118
+                Me.TextBoxPlayNear.Text = reader.ReadByte
 
-            reader.BaseStream.Position = 24254123
-            Me.TextBoxPlayFar.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254123
+                Me.TextBoxPlayFar.Text = reader.ReadByte
 
-            reader.BaseStream.Position = 24254986
-            Me.TextBoxNormalBlimpHeight.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254994
-            Me.TextBoxNormalBlimpNear.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254999
-            Me.TextBoxNormalBlimpFar.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254986
+                Me.TextBoxNormalBlimpHeight.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254994
+                Me.TextBoxNormalBlimpNear.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254999
+                Me.TextBoxNormalBlimpFar.Text = reader.ReadByte
 
-            ' --------------------  Angles  PES '14-----------------------------------
+                ' --------------------  Angles  PES '14-----------------------------------
 
-            reader.BaseStream.Position = 29386274
-            ' Live broadcast: 29386250 + 24 = 29386274. The other angles follow the same +24 rule,
-            ' for example 24254986 + 24 = 24255010.
-            Me.TextBoxAngleLiveBroad.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254098
-            Me.TextBoxAngleVertiWide.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254134
-            Me.TextBoxAnglePlayer.Text = reader.ReadByte
-            reader.BaseStream.Position = 24255010
-            Me.TextBoxAngleBlimp.Text = reader.ReadByte
+                reader.BaseStream.Position = 29386274
+                ' Live broadcast: 29386250 + 24 = 29386274. The other angles follow the same +24 rule,
+                ' for example 24254986 + 24 = 24255010.
+                Me.TextBoxAngleLiveBroad.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254098
+                Me.TextBoxAngleVertiWide.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254134
+                Me.TextBoxAnglePlayer.Text = reader.ReadByte
+                reader.BaseStream.Position = 24255010
+                Me.TextBoxAngleBlimp.Text = reader.ReadByte
 
-            ' --------------------  Modulators  PES '14 -----------------------------------
+                ' --------------------  Modulators  PES '14 -----------------------------------
 
-            reader.BaseStream.Position = 29386275
-            ' Each modulator byte directly follows its angle byte: 29386274 + 1 = 29386275.
-            Me.TextBoxModulatorLiveBroad.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254099
-            Me.TextBoxModulatorVertiWide.Text = reader.ReadByte
-            reader.BaseStream.Position = 24254135
-            Me.TextBoxModulatorPlayer.Text = reader.ReadByte
-            reader.BaseStream.Position = 24255011
-            Me.TextBoxModulatorBlimp.Text = reader.ReadByte
-            reader.Close()
+                reader.BaseStream.Position = 29386275
+                ' Each modulator byte directly follows its angle byte: 29386274 + 1 = 29386275.
+                Me.TextBoxModulatorLiveBroad.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254099
+                Me.TextBoxModulatorVertiWide.Text = reader.ReadByte
+                reader.BaseStream.Position = 24254135
+                Me.TextBoxModulatorPlayer.Text = reader.ReadByte
+                reader.BaseStream.Position = 24255011
+                Me.TextBoxModulatorBlimp.Text = reader.ReadByte
+            End Using
 
             ' ----------System.bin --------------
             Dim fd2 As OpenFileDialog = New OpenFileDialog()
@@ -542,19 +545,19 @@ Partial Public Class CameraSettings
                 Dim dateiSystem As String = fd2.FileName
                 Me.TextBoxPfadSystem.Text = dateiSystem
 
-                Dim reader2 As New BinaryReader(fd2.OpenFile(), System.Text.Encoding.Default)
-                Dim asort As Byte()
-                Dim allBytes As Byte()
+                Using reader2 As New BinaryReader(fd2.OpenFile(), System.Text.Encoding.Default)
+                    Dim asort As Byte()
+                    Dim allBytes As Byte()
 
-                ' The whole file is read again by path, separately from reader2, and the
-                ' decryption works on that byte array.
-                asort = File.ReadAllBytes(TextBoxPfadSystem.Text)
-                allBytes = BinFileUtility.BinFile.decryptFile(asort)
-                ' WriteAllBytes replaces any earlier backup. The data\temp folder under the
-                ' startup path must already exist, or the write throws.
-                File.WriteAllBytes(Application.StartupPath + "/data/temp/system.bin.bak", allBytes)
+                    ' The whole file is read again by path, separately from reader2, and the
+                    ' decryption works on that byte array.
+                    asort = File.ReadAllBytes(TextBoxPfadSystem.Text)
+                    allBytes = BinFileUtility.BinFile.decryptFile(asort)
+                    ' WriteAllBytes replaces any earlier backup. The data\temp folder under the
+                    ' startup path must already exist, or the write throws.
+                    File.WriteAllBytes(Application.StartupPath + "/data/temp/system.bin.bak", allBytes)
 
-                reader2.Close()
+                End Using
             End If
 
 

@@ -21,280 +21,280 @@ Partial Public Class CameraSettings
         ' to 255, or CByte throws and the writes after it do not happen. Bytes written before the
         ' failing field are already in the file. CByte rounds fractional text, and halves go to
         ' the even number: "12.5" is saved as 12.
-        Dim output As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+        Using output As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
 
-        '##########################################################################################################################################
-        ' NORMAL 
-        '##########################################################################################################################################
-        ' Height  
-        output.BaseStream.Position = &H10C497E
-        Dim Saver10 As Byte = CByte(TextBoxNormalWideHeight.Text)
-        output.Write(Saver10)
+            '##########################################################################################################################################
+            ' NORMAL 
+            '##########################################################################################################################################
+            ' Height  
+            output.BaseStream.Position = &H10C497E
+            Dim Saver10 As Byte = CByte(TextBoxNormalWideHeight.Text)
+            output.Write(Saver10)
 
-        output.BaseStream.Position = &H10C4986
-        Dim Saver2 As Byte = CByte(TextBoxNormalwideNear.Text)
-        output.Write(Saver2)
+            output.BaseStream.Position = &H10C4986
+            Dim Saver2 As Byte = CByte(TextBoxNormalwideNear.Text)
+            output.Write(Saver2)
 
-        output.BaseStream.Position = &H10C498B
-        Dim Saver3 As Byte = CByte(TextBoxNormalWideFar.Text)
-        output.Write(Saver3)
+            output.BaseStream.Position = &H10C498B
+            Dim Saver3 As Byte = CByte(TextBoxNormalWideFar.Text)
+            output.Write(Saver3)
 
-        '##########################################################################################################################################
-        ' BLIMP 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' BLIMP 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C4A16
-        ' The Blimp block follows the same spacing: Height at &H10C4A16, Near at &H10C4A1E, Far at
-        ' &H10C4A23.
-        Dim Saver44 As Byte = CByte(TextBoxNormalBlimpHeight.Text)
-        output.Write(Saver44)
-        ' Near
-        output.BaseStream.Position = &H10C4A1E
-        Dim Saver45 As Byte = CByte(TextBoxNormalBlimpNear.Text)
-        output.Write(Saver45)
-        ' Far
-        output.BaseStream.Position = &H10C4A23
-        Dim Saver46 As Byte = CByte(TextBoxNormalBlimpFar.Text)
-        output.Write(Saver46)
+            ' Height 
+            output.BaseStream.Position = &H10C4A16
+            ' The Blimp block follows the same spacing: Height at &H10C4A16, Near at &H10C4A1E, Far at
+            ' &H10C4A23.
+            Dim Saver44 As Byte = CByte(TextBoxNormalBlimpHeight.Text)
+            output.Write(Saver44)
+            ' Near
+            output.BaseStream.Position = &H10C4A1E
+            Dim Saver45 As Byte = CByte(TextBoxNormalBlimpNear.Text)
+            output.Write(Saver45)
+            ' Far
+            output.BaseStream.Position = &H10C4A23
+            Dim Saver46 As Byte = CByte(TextBoxNormalBlimpFar.Text)
+            output.Write(Saver46)
 
-        '##########################################################################################################################################
-        ' Pitch 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Pitch 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C49CA
-        Dim Saver19 As Byte = CByte(TextBoxPitchHeight.Text)
-        output.Write(Saver19)
-        ' Near
-        output.BaseStream.Position = &H10C49D2
-        Dim Saver17 As Byte = CByte(TextBoxPitchNear.Text)
-        output.Write(Saver17)
-        ' Far
-        output.BaseStream.Position = &H10C49D7
-        Dim Saver18 As Byte = CByte(TextBoxPitchFar.Text)
-        output.Write(Saver18)
+            ' Height 
+            output.BaseStream.Position = &H10C49CA
+            Dim Saver19 As Byte = CByte(TextBoxPitchHeight.Text)
+            output.Write(Saver19)
+            ' Near
+            output.BaseStream.Position = &H10C49D2
+            Dim Saver17 As Byte = CByte(TextBoxPitchNear.Text)
+            output.Write(Saver17)
+            ' Far
+            output.BaseStream.Position = &H10C49D7
+            Dim Saver18 As Byte = CByte(TextBoxPitchFar.Text)
+            output.Write(Saver18)
 
-        '##########################################################################################################################################
-        ' VERTICALWIDE 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' VERTICALWIDE 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C4C76
-        Dim Saver29 As Byte = CByte(TextBoxVertWideHeight.Text)
-        output.Write(Saver29)
-        ' Near
-        output.BaseStream.Position = &H10C4C7E
-        Dim Saver30 As Byte = CByte(TextBoxVertWideNear.Text)
-        output.Write(Saver30)
-        ' Far
-        output.BaseStream.Position = &H10C4C83
-        Dim Saver31 As Byte = CByte(TextBoxVertWideFar.Text)
-        output.Write(Saver31)
+            ' Height 
+            output.BaseStream.Position = &H10C4C76
+            Dim Saver29 As Byte = CByte(TextBoxVertWideHeight.Text)
+            output.Write(Saver29)
+            ' Near
+            output.BaseStream.Position = &H10C4C7E
+            Dim Saver30 As Byte = CByte(TextBoxVertWideNear.Text)
+            output.Write(Saver30)
+            ' Far
+            output.BaseStream.Position = &H10C4C83
+            Dim Saver31 As Byte = CByte(TextBoxVertWideFar.Text)
+            output.Write(Saver31)
 
-        '##########################################################################################################################################
-        ' PLAB 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' PLAB 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C4CC2
-        Dim Saver23 As Byte = CByte(TextBoxPlayHeight.Text)
-        output.Write(Saver23)
-        ' Near
-        output.BaseStream.Position = &H10C4CCA
-        Dim Saver24 As Byte = CByte(TextBoxPlayNear.Text)
-        output.Write(Saver24)
-        ' Far
-        output.BaseStream.Position = &H10C4CCF
-        Dim Saver25 As Byte = CByte(TextBoxPlayFar.Text)
-        output.Write(Saver25)
+            ' Height 
+            output.BaseStream.Position = &H10C4CC2
+            Dim Saver23 As Byte = CByte(TextBoxPlayHeight.Text)
+            output.Write(Saver23)
+            ' Near
+            output.BaseStream.Position = &H10C4CCA
+            Dim Saver24 As Byte = CByte(TextBoxPlayNear.Text)
+            output.Write(Saver24)
+            ' Far
+            output.BaseStream.Position = &H10C4CCF
+            Dim Saver25 As Byte = CByte(TextBoxPlayFar.Text)
+            output.Write(Saver25)
 
-        '##########################################################################################################################################
-        ' LIVEBROAD 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' LIVEBROAD 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C4AFA
-        Dim Saver1 As Byte = CByte(TextBoxLiveBroadHeight.Text)
-        output.Write(Saver1)
-        ' Near
-        output.BaseStream.Position = &H10C4B02
-        Dim Saver13 As Byte = CByte(TextBoxLiveBroadNear.Text)
-        output.Write(Saver13)
-        ' Far
-        output.BaseStream.Position = &H10C4B07
-        Dim Saver14 As Byte = CByte(TextBoxLiveBroadFar.Text)
-        output.Write(Saver14)
+            ' Height 
+            output.BaseStream.Position = &H10C4AFA
+            Dim Saver1 As Byte = CByte(TextBoxLiveBroadHeight.Text)
+            output.Write(Saver1)
+            ' Near
+            output.BaseStream.Position = &H10C4B02
+            Dim Saver13 As Byte = CByte(TextBoxLiveBroadNear.Text)
+            output.Write(Saver13)
+            ' Far
+            output.BaseStream.Position = &H10C4B07
+            Dim Saver14 As Byte = CByte(TextBoxLiveBroadFar.Text)
+            output.Write(Saver14)
 
-        '##########################################################################################################################################
-        ' MIDRANGE 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' MIDRANGE 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C48E6
-        Dim Saver4 As Byte = CByte(TextBoxMidRangeHeight.Text)
-        output.Write(Saver4)
-        ' Near
-        output.BaseStream.Position = &H10C48EE
-        Dim Saver5 As Byte = CByte(TextBoxMidRangeNear.Text)
-        output.Write(Saver5)
-        ' Far
-        output.BaseStream.Position = &H10C48F3
-        Dim Saver6 As Byte = CByte(TextBoxMidRangeFar.Text)
-        output.Write(Saver6)
+            ' Height 
+            output.BaseStream.Position = &H10C48E6
+            Dim Saver4 As Byte = CByte(TextBoxMidRangeHeight.Text)
+            output.Write(Saver4)
+            ' Near
+            output.BaseStream.Position = &H10C48EE
+            Dim Saver5 As Byte = CByte(TextBoxMidRangeNear.Text)
+            output.Write(Saver5)
+            ' Far
+            output.BaseStream.Position = &H10C48F3
+            Dim Saver6 As Byte = CByte(TextBoxMidRangeFar.Text)
+            output.Write(Saver6)
 
-        '##########################################################################################################################################
-        ' Long 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Long 
+            '##########################################################################################################################################
 
-        ' Height 
-        output.BaseStream.Position = &H10C4932
-        Dim Saver7 As Byte = CByte(TextBoxLongHeight.Text)
-        output.Write(Saver7)
-        ' Near
-        output.BaseStream.Position = &H10C493A
-        Dim Saver8 As Byte = CByte(TextBoxLongNear.Text)
-        output.Write(Saver8)
-        ' Far
-        output.BaseStream.Position = &H10C493F
-        Dim Saver9 As Byte = CByte(TextBoxLongFar.Text)
-        output.Write(Saver9)
+            ' Height 
+            output.BaseStream.Position = &H10C4932
+            Dim Saver7 As Byte = CByte(TextBoxLongHeight.Text)
+            output.Write(Saver7)
+            ' Near
+            output.BaseStream.Position = &H10C493A
+            Dim Saver8 As Byte = CByte(TextBoxLongNear.Text)
+            output.Write(Saver8)
+            ' Far
+            output.BaseStream.Position = &H10C493F
+            Dim Saver9 As Byte = CByte(TextBoxLongFar.Text)
+            output.Write(Saver9)
 
-        '##########################################################################################################################################
-        ' Angle Pitch 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Pitch 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C49E2
-        ' Angle is one byte at Height + &H18, so Pitch Angle is at &H10C49CA + &H18 = &H10C49E2.
-        Dim Saver11 As Byte = CByte(TextBoxAnglePitch.Text)
-        output.Write(Saver11)
+            output.BaseStream.Position = &H10C49E2
+            ' Angle is one byte at Height + &H18, so Pitch Angle is at &H10C49CA + &H18 = &H10C49E2.
+            Dim Saver11 As Byte = CByte(TextBoxAnglePitch.Text)
+            output.Write(Saver11)
 
-        '##########################################################################################################################################
-        ' Angle Wide 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Wide 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4996
-        Dim Saver21 As Byte = CByte(TextBoxAngleWide.Text)
-        output.Write(Saver21)
+            output.BaseStream.Position = &H10C4996
+            Dim Saver21 As Byte = CByte(TextBoxAngleWide.Text)
+            output.Write(Saver21)
 
-        '##########################################################################################################################################
-        ' Angle Long 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Long 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C494A
-        Dim Saver33 As Byte = CByte(TextBoxAnglelLong.Text)
-        output.Write(Saver33)
+            output.BaseStream.Position = &H10C494A
+            Dim Saver33 As Byte = CByte(TextBoxAnglelLong.Text)
+            output.Write(Saver33)
 
-        '##########################################################################################################################################
-        ' Angle Midrange 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Midrange 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C48FE
-        Dim Saver41 As Byte = CByte(TextBoxAngleMidRange.Text)
-        output.Write(Saver41)
+            output.BaseStream.Position = &H10C48FE
+            Dim Saver41 As Byte = CByte(TextBoxAngleMidRange.Text)
+            output.Write(Saver41)
 
-        '##########################################################################################################################################
-        ' Angle LiveBroad 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle LiveBroad 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4B12
-        Dim Saver51 As Byte = CByte(TextBoxAngleLiveBroad.Text)
-        output.Write(Saver51)
+            output.BaseStream.Position = &H10C4B12
+            Dim Saver51 As Byte = CByte(TextBoxAngleLiveBroad.Text)
+            output.Write(Saver51)
 
-        '##########################################################################################################################################
-        ' Angle Blimp 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Blimp 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4A2E
-        Dim Saver61 As Byte = CByte(TextBoxAngleBlimp.Text)
-        output.Write(Saver61)
+            output.BaseStream.Position = &H10C4A2E
+            Dim Saver61 As Byte = CByte(TextBoxAngleBlimp.Text)
+            output.Write(Saver61)
 
-        '##########################################################################################################################################
-        ' Angle Vertiwide 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Vertiwide 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4C8E
-        Dim Saver71 As Byte = CByte(TextBoxAngleVertiWide.Text)
-        output.Write(Saver71)
+            output.BaseStream.Position = &H10C4C8E
+            Dim Saver71 As Byte = CByte(TextBoxAngleVertiWide.Text)
+            output.Write(Saver71)
 
-        '##########################################################################################################################################
-        ' Angle Player 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Angle Player 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4CDA
-        Dim Saver81 As Byte = CByte(TextBoxAnglePlayer.Text)
-        output.Write(Saver81)
+            output.BaseStream.Position = &H10C4CDA
+            Dim Saver81 As Byte = CByte(TextBoxAnglePlayer.Text)
+            output.Write(Saver81)
 
-        '##########################################################################################################################################
-        ' Modulator Pitch 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Pitch 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C49E3
-        ' Modulator is the byte right after Angle, so Pitch Modulator is at &H10C49E2 + 1 =
-        ' &H10C49E3.
-        Dim Saver12 As Byte = CByte(TextBoxModulatorPitch.Text)
-        output.Write(Saver12)
+            output.BaseStream.Position = &H10C49E3
+            ' Modulator is the byte right after Angle, so Pitch Modulator is at &H10C49E2 + 1 =
+            ' &H10C49E3.
+            Dim Saver12 As Byte = CByte(TextBoxModulatorPitch.Text)
+            output.Write(Saver12)
 
-        '##########################################################################################################################################
-        ' Modulator Wide 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Wide 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4997
-        Dim Saver22 As Byte = CByte(TextBoxModulatorWide.Text)
-        output.Write(Saver22)
+            output.BaseStream.Position = &H10C4997
+            Dim Saver22 As Byte = CByte(TextBoxModulatorWide.Text)
+            output.Write(Saver22)
 
-        '##########################################################################################################################################
-        ' Modulator Long 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Long 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C494B
-        Dim Saver32 As Byte = CByte(TextBoxModulatorLong.Text)
-        output.Write(Saver32)
+            output.BaseStream.Position = &H10C494B
+            Dim Saver32 As Byte = CByte(TextBoxModulatorLong.Text)
+            output.Write(Saver32)
 
-        '##########################################################################################################################################
-        ' Modulator Midrange 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Midrange 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C48FF
-        Dim Saver42 As Byte = CByte(TextBoxModulatorMidRange.Text)
-        output.Write(Saver42)
+            output.BaseStream.Position = &H10C48FF
+            Dim Saver42 As Byte = CByte(TextBoxModulatorMidRange.Text)
+            output.Write(Saver42)
 
-        '##########################################################################################################################################
-        ' Modulator LiveBroad 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator LiveBroad 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4B13
-        Dim Saver52 As Byte = CByte(TextBoxModulatorLiveBroad.Text)
-        output.Write(Saver52)
+            output.BaseStream.Position = &H10C4B13
+            Dim Saver52 As Byte = CByte(TextBoxModulatorLiveBroad.Text)
+            output.Write(Saver52)
 
-        '##########################################################################################################################################
-        ' Modulator Blimp 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Blimp 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4A2F
-        Dim Saver62 As Byte = CByte(TextBoxModulatorBlimp.Text)
-        output.Write(Saver62)
+            output.BaseStream.Position = &H10C4A2F
+            Dim Saver62 As Byte = CByte(TextBoxModulatorBlimp.Text)
+            output.Write(Saver62)
 
-        '##########################################################################################################################################
-        ' Modulator Vertiwide 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Vertiwide 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4C8F
-        Dim Saver72 As Byte = CByte(TextBoxModulatorVertiWide.Text)
-        output.Write(Saver72)
+            output.BaseStream.Position = &H10C4C8F
+            Dim Saver72 As Byte = CByte(TextBoxModulatorVertiWide.Text)
+            output.Write(Saver72)
 
-        '##########################################################################################################################################
-        ' Modulator Player 
-        '##########################################################################################################################################
+            '##########################################################################################################################################
+            ' Modulator Player 
+            '##########################################################################################################################################
 
-        output.BaseStream.Position = &H10C4CDB
-        Dim Saver82 As Byte = CByte(TextBoxModulatorPlayer.Text)
-        output.Write(Saver82)
+            output.BaseStream.Position = &H10C4CDB
+            Dim Saver82 As Byte = CByte(TextBoxModulatorPlayer.Text)
+            output.Write(Saver82)
 
-        ' File.Open with only a mode opens the file with no sharing. This writer must be closed
-        ' before any of the blocks below call File.Open on the same path again, or that second
-        ' open fails.
-        output.Close()
+            ' File.Open with only a mode opens the file with no sharing. This writer must be closed
+            ' before any of the blocks below call File.Open on the same path again, or that second
+            ' open fails.
+        End Using
 
         '##########################################################################################################################################
         ' Broadcasting Hidden
@@ -308,22 +308,22 @@ Partial Public Class CameraSettings
             ' moves SelectedIndex and Text to item j. The inner loop then runs once with i = j, so
             ' list item k goes to the byte at base + k. For example, item 3 goes to &H10C492C + 3
             ' = &H10C492F. Selecting every item leaves the last one selected afterwards.
-            Dim output4 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            ' With an empty list the loop does not run, and the file is opened and closed
-            ' unchanged.
-            For j As Integer = 0 To ListBoxPES2013HiddenClose.Items.Count - 1
-                ListBoxPES2013HiddenClose.SetSelected(j, True)
-                For i As Integer = ListBoxPES2013HiddenClose.SelectedIndex To ListBoxPES2013HiddenClose.SelectedIndex
-                    Dim Saver As Byte
-                    ' The Close list starts at &H10C492C. This is &H6 bytes below the Long Height
-                    ' offset at &H10C4932, so a list of 7 or more items reaches that Height byte.
-                    output4.BaseStream.Position = &H10C492C + i * 1
-                    Saver = CByte(ListBoxPES2013HiddenClose.Text)
-                    output4.Write(Saver)
+            Using output4 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                ' With an empty list the loop does not run, and the file is opened and closed
+                ' unchanged.
+                For j As Integer = 0 To ListBoxPES2013HiddenClose.Items.Count - 1
+                    ListBoxPES2013HiddenClose.SetSelected(j, True)
+                    For i As Integer = ListBoxPES2013HiddenClose.SelectedIndex To ListBoxPES2013HiddenClose.SelectedIndex
+                        Dim Saver As Byte
+                        ' The Close list starts at &H10C492C. This is &H6 bytes below the Long Height
+                        ' offset at &H10C4932, so a list of 7 or more items reaches that Height byte.
+                        output4.BaseStream.Position = &H10C492C + i * 1
+                        Saver = CByte(ListBoxPES2013HiddenClose.Text)
+                        output4.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output4.Close()
+            End Using
 
         End If
 
@@ -334,21 +334,21 @@ Partial Public Class CameraSettings
             ' Wide, Long and BroadcastingClose all write from the same base, &H10C4AF4. When more
             ' than one is checked, the block that runs later overwrites the shared indexes. The
             ' order is Wide, then Long, then BroadcastingClose, so the last checked one wins.
-            Dim output3 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingWide.Items.Count - 1
-                ListBoxPES2013HiddenBroadcastingWide.SetSelected(j, True)
-                For i As Integer = ListBoxPES2013HiddenBroadcastingWide.SelectedIndex To ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
-                    Dim Saver As Byte
-                    ' Item k is written to &H10C4AF4 + k. This is &H6 bytes below the LiveBroad
-                    ' Height offset at &H10C4AFA, so a list of 7 or more items reaches that Height
-                    ' byte.
-                    output3.BaseStream.Position = &H10C4AF4 + i * 1
-                    Saver = CByte(ListBoxPES2013HiddenBroadcastingWide.Text)
-                    output3.Write(Saver)
+            Using output3 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingWide.Items.Count - 1
+                    ListBoxPES2013HiddenBroadcastingWide.SetSelected(j, True)
+                    For i As Integer = ListBoxPES2013HiddenBroadcastingWide.SelectedIndex To ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
+                        Dim Saver As Byte
+                        ' Item k is written to &H10C4AF4 + k. This is &H6 bytes below the LiveBroad
+                        ' Height offset at &H10C4AFA, so a list of 7 or more items reaches that Height
+                        ' byte.
+                        output3.BaseStream.Position = &H10C4AF4 + i * 1
+                        Saver = CByte(ListBoxPES2013HiddenBroadcastingWide.Text)
+                        output3.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output3.Close()
+            End Using
 
         End If
 
@@ -358,18 +358,18 @@ Partial Public Class CameraSettings
 
             ' This uses the same per-item rule as the Close list: item k is written to &H10C4AF4 +
             ' k, and the byte range is shared with Wide and BroadcastingClose.
-            Dim output2 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingLong.Items.Count - 1
-                ListBoxPES2013HiddenBroadcastingLong.SetSelected(j, True)
-                For i As Integer = ListBoxPES2013HiddenBroadcastingLong.SelectedIndex To ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
-                    Dim Saver As Byte
-                    output2.BaseStream.Position = &H10C4AF4 + i * 1
-                    Saver = CByte(ListBoxPES2013HiddenBroadcastingLong.Text)
-                    output2.Write(Saver)
+            Using output2 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingLong.Items.Count - 1
+                    ListBoxPES2013HiddenBroadcastingLong.SetSelected(j, True)
+                    For i As Integer = ListBoxPES2013HiddenBroadcastingLong.SelectedIndex To ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
+                        Dim Saver As Byte
+                        output2.BaseStream.Position = &H10C4AF4 + i * 1
+                        Saver = CByte(ListBoxPES2013HiddenBroadcastingLong.Text)
+                        output2.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output2.Close()
+            End Using
 
         End If
 
@@ -379,18 +379,18 @@ Partial Public Class CameraSettings
 
             ' This block runs last of the three that share &H10C4AF4. When it is checked, its
             ' values win at every index its list covers.
-            Dim output24 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingClose.Items.Count - 1
-                ListBoxPES2013HiddenBroadcastingClose.SetSelected(j, True)
-                For i As Integer = ListBoxPES2013HiddenBroadcastingClose.SelectedIndex To ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
-                    Dim Saver As Byte
-                    output24.BaseStream.Position = &H10C4AF4 + i * 1
-                    Saver = CByte(ListBoxPES2013HiddenBroadcastingClose.Text)
-                    output24.Write(Saver)
+            Using output24 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingClose.Items.Count - 1
+                    ListBoxPES2013HiddenBroadcastingClose.SetSelected(j, True)
+                    For i As Integer = ListBoxPES2013HiddenBroadcastingClose.SelectedIndex To ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
+                        Dim Saver As Byte
+                        output24.BaseStream.Position = &H10C4AF4 + i * 1
+                        Saver = CByte(ListBoxPES2013HiddenBroadcastingClose.Text)
+                        output24.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output24.Close()
+            End Using
 
         End If
 
@@ -402,18 +402,18 @@ Partial Public Class CameraSettings
 
             ' Item k is written to &H10C4CBC + k. This is &H6 bytes below the Player Height offset
             ' at &H10C4CC2, so a list of 7 or more items reaches that Height byte.
-            Dim output5 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            For z As Integer = 0 To ListBoxPES2013HiddenFront.Items.Count - 1
-                ListBoxPES2013HiddenFront.SetSelected(z, True)
-                For v As Integer = ListBoxPES2013HiddenFront.SelectedIndex To ListBoxPES2013HiddenFront.SelectedIndex
-                    Dim Saver As Byte
-                    output5.BaseStream.Position = &H10C4CBC + v * 1
-                    Saver = CByte(ListBoxPES2013HiddenFront.Text)
-                    output5.Write(Saver)
+            Using output5 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                For z As Integer = 0 To ListBoxPES2013HiddenFront.Items.Count - 1
+                    ListBoxPES2013HiddenFront.SetSelected(z, True)
+                    For v As Integer = ListBoxPES2013HiddenFront.SelectedIndex To ListBoxPES2013HiddenFront.SelectedIndex
+                        Dim Saver As Byte
+                        output5.BaseStream.Position = &H10C4CBC + v * 1
+                        Saver = CByte(ListBoxPES2013HiddenFront.Text)
+                        output5.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output5.Close()
+            End Using
 
         End If
 
@@ -425,18 +425,18 @@ Partial Public Class CameraSettings
 
             ' Item k is written to &H10C4C70 + k. This is &H6 bytes below the VerticalWide Height
             ' offset at &H10C4C76, so a list of 7 or more items reaches that Height byte.
-            Dim output11 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
-            For z As Integer = 0 To ListBoxPES2013HiddenVerticalFar.Items.Count - 1
-                ListBoxPES2013HiddenVerticalFar.SetSelected(z, True)
-                For v As Integer = ListBoxPES2013HiddenVerticalFar.SelectedIndex To ListBoxPES2013HiddenVerticalFar.SelectedIndex
-                    Dim Saver As Byte
-                    output11.BaseStream.Position = &H10C4C70 + v * 1
-                    Saver = CByte(ListBoxPES2013HiddenVerticalFar.Text)
-                    output11.Write(Saver)
+            Using output11 As New System.IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+                For z As Integer = 0 To ListBoxPES2013HiddenVerticalFar.Items.Count - 1
+                    ListBoxPES2013HiddenVerticalFar.SetSelected(z, True)
+                    For v As Integer = ListBoxPES2013HiddenVerticalFar.SelectedIndex To ListBoxPES2013HiddenVerticalFar.SelectedIndex
+                        Dim Saver As Byte
+                        output11.BaseStream.Position = &H10C4C70 + v * 1
+                        Saver = CByte(ListBoxPES2013HiddenVerticalFar.Text)
+                        output11.Write(Saver)
+                    Next
                 Next
-            Next
 
-            output11.Close()
+            End Using
 
         End If
 
@@ -472,95 +472,95 @@ Partial Public Class CameraSettings
             TextBoxPfad.Text = NewPfad
             ' OpenFile gives a read-only stream, so loading never changes the program file. The
             ' encoding has no effect, because only ReadByte is used.
-            Dim Saving As New BinaryReader([OF].OpenFile, System.Text.Encoding.Default)
+            Using Saving As New BinaryReader([OF].OpenFile, System.Text.Encoding.Default)
 
-            ' ############### LiveBroad
+                ' ############### LiveBroad
 
-            ' Height
-            Saving.BaseStream.Position = &H1C05A0A
-            ' ReadByte returns a Byte, and assigning it to Text shows it in decimal, so a byte of
-            ' &H1E appears as "30". The save handlers turn this text back into a byte with CByte.
-            ' ReadByte throws if a position is past the end of the file, and the text boxes filled
-            ' before that keep their new values.
-            TextBoxLiveBroadHeight.Text = Saving.ReadByte
-            ' Near
-            Saving.BaseStream.Position = &H1C05A12
-            TextBoxLiveBroadNear.Text = Saving.ReadByte
-            ' Far
-            Saving.BaseStream.Position = &H1C05A17
-            TextBoxLiveBroadFar.Text = Saving.ReadByte
+                ' Height
+                Saving.BaseStream.Position = &H1C05A0A
+                ' ReadByte returns a Byte, and assigning it to Text shows it in decimal, so a byte of
+                ' &H1E appears as "30". The save handlers turn this text back into a byte with CByte.
+                ' ReadByte throws if a position is past the end of the file, and the text boxes filled
+                ' before that keep their new values.
+                TextBoxLiveBroadHeight.Text = Saving.ReadByte
+                ' Near
+                Saving.BaseStream.Position = &H1C05A12
+                TextBoxLiveBroadNear.Text = Saving.ReadByte
+                ' Far
+                Saving.BaseStream.Position = &H1C05A17
+                TextBoxLiveBroadFar.Text = Saving.ReadByte
 
-            ' ############### Verticalwide
+                ' ############### Verticalwide
 
-            ' Height
-            Saving.BaseStream.Position = &H1720A7A
-            TextBoxVertWideHeight.Text = Saving.ReadByte
-            ' Near
-            Saving.BaseStream.Position = &H1720A82
-            TextBoxVertWideNear.Text = Saving.ReadByte
-            ' Far
-            Saving.BaseStream.Position = &H1720A87
-            TextBoxVertWideFar.Text = Saving.ReadByte
+                ' Height
+                Saving.BaseStream.Position = &H1720A7A
+                TextBoxVertWideHeight.Text = Saving.ReadByte
+                ' Near
+                Saving.BaseStream.Position = &H1720A82
+                TextBoxVertWideNear.Text = Saving.ReadByte
+                ' Far
+                Saving.BaseStream.Position = &H1720A87
+                TextBoxVertWideFar.Text = Saving.ReadByte
 
-            ' ############### Player
+                ' ############### Player
 
-            ' Height
-            Saving.BaseStream.Position = &H1720A9E
-            TextBoxPlayHeight.Text = Saving.ReadByte
-            ' Near
-            Saving.BaseStream.Position = &H1720AA6
-            TextBoxPlayNear.Text = Saving.ReadByte
-            ' Far
-            Saving.BaseStream.Position = &H1720AAB
-            TextBoxPlayFar.Text = Saving.ReadByte
+                ' Height
+                Saving.BaseStream.Position = &H1720A9E
+                TextBoxPlayHeight.Text = Saving.ReadByte
+                ' Near
+                Saving.BaseStream.Position = &H1720AA6
+                TextBoxPlayNear.Text = Saving.ReadByte
+                ' Far
+                Saving.BaseStream.Position = &H1720AAB
+                TextBoxPlayFar.Text = Saving.ReadByte
 
-            ' ############### Blimp
+                ' ############### Blimp
 
-            ' Height
-            Saving.BaseStream.Position = &H1720E0A
-            TextBoxNormalBlimpHeight.Text = Saving.ReadByte
-            ' Near
-            Saving.BaseStream.Position = &H1720E12
-            TextBoxNormalBlimpNear.Text = Saving.ReadByte
-            ' Far
-            Saving.BaseStream.Position = &H1720E17
-            TextBoxNormalBlimpFar.Text = Saving.ReadByte
+                ' Height
+                Saving.BaseStream.Position = &H1720E0A
+                TextBoxNormalBlimpHeight.Text = Saving.ReadByte
+                ' Near
+                Saving.BaseStream.Position = &H1720E12
+                TextBoxNormalBlimpNear.Text = Saving.ReadByte
+                ' Far
+                Saving.BaseStream.Position = &H1720E17
+                TextBoxNormalBlimpFar.Text = Saving.ReadByte
 
-            ' ############### Angle LiveBroad
-            Saving.BaseStream.Position = &H1C05A22
-            TextBoxAngleLiveBroad.Text = Saving.ReadByte
-
-
-            ' ############### Angle Verticalwide
-            Saving.BaseStream.Position = &H1720A92
-            TextBoxAngleVertiWide.Text = Saving.ReadByte
-
-            ' ############### Angle Player
-            Saving.BaseStream.Position = &H1720AB6
-            TextBoxAnglePlayer.Text = Saving.ReadByte
-
-            ' ############### Angle Blimp
-            Saving.BaseStream.Position = &H1720E22
-            TextBoxAngleBlimp.Text = Saving.ReadByte
-
-            ' ############### Modulator LiveBroad
-            Saving.BaseStream.Position = &H1C05A23
-            TextBoxModulatorLiveBroad.Text = Saving.ReadByte
+                ' ############### Angle LiveBroad
+                Saving.BaseStream.Position = &H1C05A22
+                TextBoxAngleLiveBroad.Text = Saving.ReadByte
 
 
-            ' ############### Modulator Verticalwide
-            Saving.BaseStream.Position = &H1720A93
-            TextBoxModulatorVertiWide.Text = Saving.ReadByte
+                ' ############### Angle Verticalwide
+                Saving.BaseStream.Position = &H1720A92
+                TextBoxAngleVertiWide.Text = Saving.ReadByte
 
-            ' ############### Modulator Player
-            Saving.BaseStream.Position = &H1720AB7
-            TextBoxModulatorPlayer.Text = Saving.ReadByte
+                ' ############### Angle Player
+                Saving.BaseStream.Position = &H1720AB6
+                TextBoxAnglePlayer.Text = Saving.ReadByte
 
-            ' ############### Modulator Blimp
-            Saving.BaseStream.Position = &H1720E23
-            TextBoxModulatorBlimp.Text = Saving.ReadByte
+                ' ############### Angle Blimp
+                Saving.BaseStream.Position = &H1720E22
+                TextBoxAngleBlimp.Text = Saving.ReadByte
 
-            Saving.Close()
+                ' ############### Modulator LiveBroad
+                Saving.BaseStream.Position = &H1C05A23
+                TextBoxModulatorLiveBroad.Text = Saving.ReadByte
+
+
+                ' ############### Modulator Verticalwide
+                Saving.BaseStream.Position = &H1720A93
+                TextBoxModulatorVertiWide.Text = Saving.ReadByte
+
+                ' ############### Modulator Player
+                Saving.BaseStream.Position = &H1720AB7
+                TextBoxModulatorPlayer.Text = Saving.ReadByte
+
+                ' ############### Modulator Blimp
+                Saving.BaseStream.Position = &H1720E23
+                TextBoxModulatorBlimp.Text = Saving.ReadByte
+
+            End Using
 
             ' This second dialog is optional. Cancelling it still leaves the camera values loaded
             ' above.
@@ -575,19 +575,19 @@ Partial Public Class CameraSettings
 
                 ' OpenFile gives a read-only stream on the chosen file, while ReadAllBytes reads
                 ' the same file by its path.
-                Dim SavingSystem As New BinaryReader(OFsystem.OpenFile, System.Text.Encoding.Default)
+                Using SavingSystem As New BinaryReader(OFsystem.OpenFile, System.Text.Encoding.Default)
 
-                ' Decryption works on the whole file in memory. The system.bin that was chosen is
-                ' only read, never written back.
-                Dim FileData As Byte() = System.IO.File.ReadAllBytes(TextBoxPfadSystem.Text)
-                Dim Files As Byte() = BinFile.decryptFile(FileData)
+                    ' Decryption works on the whole file in memory. The system.bin that was chosen is
+                    ' only read, never written back.
+                    Dim FileData As Byte() = System.IO.File.ReadAllBytes(TextBoxPfadSystem.Text)
+                    Dim Files As Byte() = BinFile.decryptFile(FileData)
 
-                ' WriteAllBytes replaces any earlier backup at this path. It does not create
-                ' folders, so data\temp must already exist under the startup folder, or the write
-                ' throws.
-                System.IO.File.WriteAllBytes(Application.StartupPath & "/data/temp/system.bin.bak", Files)
+                    ' WriteAllBytes replaces any earlier backup at this path. It does not create
+                    ' folders, so data\temp must already exist under the startup folder, or the write
+                    ' throws.
+                    System.IO.File.WriteAllBytes(Application.StartupPath & "/data/temp/system.bin.bak", Files)
 
-                SavingSystem.Close()
+                End Using
 
             End If
 

@@ -2098,7 +2098,7 @@ Partial Class CameraSettings
         'ListBoxPES2013HiddenClose
         '
         Me.ListBoxPES2013HiddenClose.FormattingEnabled = True
-        Me.ListBoxPES2013HiddenClose.Items.AddRange(New Object() {"102", "102", "152", "65", "53", "94", "186", "62", "0", "0", "14", "19", "0", "152", "208", "69", "0", "64", "161", "197", "0", "176", "231", "69", "0", "0", "66", "70", "0", "0", "128", "63", "205", "204", "204", "62", "0", "0"})
+        Me.ListBoxPES2013HiddenClose.Items.AddRange(New Object() {"102", "102", "152", "65", "53", "94", "186", "62", "0", "0", "14", "195", "0", "152", "208", "69", "0", "64", "161", "197", "0", "176", "231", "69", "0", "0", "66", "70", "0", "0", "128", "63", "205", "204", "204", "62", "0", "0"})
         Me.ListBoxPES2013HiddenClose.Location = New System.Drawing.Point(568, 378)
         Me.ListBoxPES2013HiddenClose.Name = "ListBoxPES2013HiddenClose"
         Me.ListBoxPES2013HiddenClose.Size = New System.Drawing.Size(108, 17)

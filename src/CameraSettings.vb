@@ -367,10 +367,9 @@ Partial Public Class CameraSettings
     End Sub
 
     Private Sub TextBoxReplayShot_TextChanged(sender As Object, e As EventArgs) Handles TextBoxReplayShot.TextChanged
-        ' The comparison turns the text into a number, so text that is not numeric, including an
-        ' empty box, raises an InvalidCastException here rather than falling through to "no
-        ' Replay".
-        If TextBoxReplayShot.Text = 23 Then
+        ' Val reads the text as a number, so text that is not numeric, including an empty box,
+        ' reads as 0 and falls through to "no Replay".
+        If Val(TextBoxReplayShot.Text) = 23 Then
             CheckBoxReplayShot.Checked = True
             LabelReplayShot.Text = "show Replay"
             Exit Sub
@@ -426,7 +425,7 @@ Partial Public Class CameraSettings
     End Sub
 
     Private Sub TextBoxReplayGoal_TextChanged(sender As Object, e As EventArgs) Handles TextBoxReplayGoal.TextChanged
-        If TextBoxReplayGoal.Text = 79 Then
+        If Val(TextBoxReplayGoal.Text) = 79 Then
             CheckBoxReplayGoal.Checked = True
             LabelGoalReplay.Text = "show Replay"
             Exit Sub
@@ -436,7 +435,7 @@ Partial Public Class CameraSettings
     End Sub
 
     Private Sub TextBoxReplayFoul_TextChanged(sender As Object, e As EventArgs) Handles TextBoxReplayFoul.TextChanged
-        If TextBoxReplayFoul.Text = 51 Then
+        If Val(TextBoxReplayFoul.Text) = 51 Then
             CheckBoxReplayFoul.Checked = True
             LabelFoulReplay.Text = "show Replay"
             Exit Sub
@@ -448,7 +447,7 @@ Partial Public Class CameraSettings
     Private Sub TextBoxReplayOffside_TextChanged(sender As Object, e As EventArgs) Handles TextBoxReplayOffside.TextChanged
         ' Only 139 counts as on. Any other number, including the 111 or 60 in the companion boxes,
         ' clears the check box.
-        If TextBoxReplayOffside.Text = 139 Then
+        If Val(TextBoxReplayOffside.Text) = 139 Then
             CheckBoxReplayOffside.Checked = True
             LabelOffsideReplay.Text = "show Replay"
             Exit Sub
@@ -459,7 +458,7 @@ Partial Public Class CameraSettings
 
     Private Sub TextBoxReplayDuring_TextChanged(sender As Object, e As EventArgs) Handles TextBoxBlurEffect.TextChanged
         ' Only 15 counts as on. Any other number, not just 233, shows the effect as off.
-        If TextBoxBlurEffect.Text = 15 Then
+        If Val(TextBoxBlurEffect.Text) = 15 Then
             CheckBoxBlurEffect.Checked = True
             LabelBlur.Text = "show during Effect"
             Exit Sub

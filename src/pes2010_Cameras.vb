@@ -171,8 +171,7 @@ Public Class pes2010_Cameras
             End If
 
 
-            ' Broad2 is written only when its box is ticked directly. CheckBoxImportAllPES2010
-            ' ticks the other seven camera boxes but never this one.
+            ' Broad2 is written when its box is ticked, directly or by CheckBoxImportAllPES2010.
             If CheckBoxPES2010TV2.Checked = True Then
 
 
@@ -2218,7 +2217,7 @@ Public Class pes2010_Cameras
     End Sub
 
     ''' <summary>
-    ''' Ticking or unticking this box sets seven of the eight camera boxes to the same state.
+    ''' Ticking or unticking this box sets all eight camera boxes to the same state.
     ''' Assigning Checked raises CheckedChanged only when the value actually changes, so boxes
     ''' already in that state do not update TextBoxCamera.
     ''' </summary>
@@ -2233,10 +2232,11 @@ Public Class pes2010_Cameras
             CheckBoxPES2010Long.Checked = True
             CheckBoxPES2010Wide.Checked = True
             CheckBoxPES2010TV1.Checked = True
+            CheckBoxPES2010TV2.Checked = True
             CheckBoxPES2010VWide.Checked = True
             CheckBoxPES2010Player.Checked = True
 
-            ' This line must follow the seven assignments above. Each assignment fires that box's
+            ' This line must follow the eight assignments above. Each assignment fires that box's
             ' CheckedChanged handler, which overwrites TextBoxCamera. Set earlier, this text would
             ' be replaced by "Player Camera".
             TextBoxCamera.Text = "all PES 2013 Cameras"
@@ -2244,16 +2244,16 @@ Public Class pes2010_Cameras
         Else
 
             ' Unticking fires each handler in turn, and each one clears TextBoxCamera.
-            ' CheckBoxPES2010TV2 keeps whatever state it had.
             CheckBoxPES2010Close.Checked = False
             CheckBoxPES2010Medium.Checked = False
             CheckBoxPES2010Long.Checked = False
             CheckBoxPES2010Wide.Checked = False
             CheckBoxPES2010TV1.Checked = False
+            CheckBoxPES2010TV2.Checked = False
             CheckBoxPES2010VWide.Checked = False
             CheckBoxPES2010Player.Checked = False
 
-            ' Also clears the text when none of the seven boxes changed state, because then no
+            ' Also clears the text when none of the eight boxes changed state, because then no
             ' camera handler ran.
             TextBoxCamera.Text = ""
 

@@ -75,7 +75,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_Close_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_Close_index_19 = CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Close_index_19)
                 CameraSettings.ListBoxPES2013HiddenClose.Items.Insert(TextBoxListBox_PES2013_Hidden_Close_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -84,7 +84,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_Close_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_Close_index_30 = CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Close_index_30)
                 CameraSettings.ListBoxPES2013HiddenClose.Items.Insert(TextBoxListBox_PES2013_Hidden_Close_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -94,7 +94,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_Close_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_Close_index_31 = CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Close_index_31)
                 CameraSettings.ListBoxPES2013HiddenClose.Items.Insert(TextBoxListBox_PES2013_Hidden_Close_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If
@@ -129,7 +129,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_19 = CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_19)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -137,7 +137,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_30 = CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_30)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -145,7 +145,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_31 = CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingWide.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_31)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingWide.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingWide_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If
@@ -179,7 +179,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_19 = CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_19)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -187,7 +187,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_30 = CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_30)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -195,7 +195,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_31 = CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingLong.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_31)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingLong.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingLong_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If
@@ -228,7 +228,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_19 = CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_19)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -236,7 +236,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_30 = CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_30)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -244,7 +244,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_31 = CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenBroadcastingClose.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_31)
                 CameraSettings.ListBoxPES2013HiddenBroadcastingClose.Items.Insert(TextBoxListBox_PES2013_Hidden_BroadcastingClose_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If
@@ -277,7 +277,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_Front_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_Front_index_19 = CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenFront.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Front_index_19)
                 CameraSettings.ListBoxPES2013HiddenFront.Items.Insert(TextBoxListBox_PES2013_Hidden_Front_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -285,7 +285,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_Front_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_Front_index_30 = CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenFront.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Front_index_30)
                 CameraSettings.ListBoxPES2013HiddenFront.Items.Insert(TextBoxListBox_PES2013_Hidden_Front_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -293,7 +293,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_Front_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_Front_index_31 = CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenFront.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenFront.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_Front_index_31)
                 CameraSettings.ListBoxPES2013HiddenFront.Items.Insert(TextBoxListBox_PES2013_Hidden_Front_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If
@@ -326,7 +326,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex = 19
             Dim TextBoxListBox_PES2013_Hidden_VerticalFar_index_19 As Integer
             TextBoxListBox_PES2013_Hidden_VerticalFar_index_19 = CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownFarSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_VerticalFar_index_19)
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.Insert(TextBoxListBox_PES2013_Hidden_VerticalFar_index_19, CameraSettings.NumericUpDownFarSide.Text)
             End If
@@ -334,7 +334,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex = 30
             Dim TextBoxListBox_PES2013_Hidden_VerticalFar_index_30 As Integer
             TextBoxListBox_PES2013_Hidden_VerticalFar_index_30 = CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraAngel.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_VerticalFar_index_30)
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.Insert(TextBoxListBox_PES2013_Hidden_VerticalFar_index_30, CameraSettings.NumericUpDownCameraAngel.Text)
             End If
@@ -342,7 +342,7 @@ Public Class pes2013_hidden_cameras
             CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex = 31
             Dim TextBoxListBox_PES2013_Hidden_VerticalFar_index_31 As Integer
             TextBoxListBox_PES2013_Hidden_VerticalFar_index_31 = CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex
-            If CameraSettings.NumericUpDownNearSide.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
+            If CameraSettings.NumericUpDownCameraModulator.Text <> "" And CameraSettings.ListBoxPES2013HiddenVerticalFar.SelectedIndex <> -1 Then
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.RemoveAt(TextBoxListBox_PES2013_Hidden_VerticalFar_index_31)
                 CameraSettings.ListBoxPES2013HiddenVerticalFar.Items.Insert(TextBoxListBox_PES2013_Hidden_VerticalFar_index_31, CameraSettings.NumericUpDownCameraModulator.Text)
             End If

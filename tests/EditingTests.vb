@@ -40,6 +40,24 @@ Public Class EditingTests
         Assert.Equal(player, {form.TextBoxPlayHeight.Text, form.TextBoxPlayNear.Text, form.TextBoxPlayFar.Text})
     End Sub
 
+    <Fact>
+    Sub ClearedSwitchBoxesTurnTheirSwitchOff()
+        Ui.Reset()
+        Dim form = Ui.Main()
+        Dim switches = {
+            Tuple.Create(form.TextBoxReplayShot, form.CheckBoxReplayShot), Tuple.Create(form.TextBoxReplayGoal, form.CheckBoxReplayGoal),
+            Tuple.Create(form.TextBoxReplayFoul, form.CheckBoxReplayFoul), Tuple.Create(form.TextBoxReplayOffside, form.CheckBoxReplayOffside),
+            Tuple.Create(form.TextBoxBlurEffect, form.CheckBoxBlurEffect), Tuple.Create(form.TextBoxGeneralSettings, form.CheckBoxGeneralunlocked),
+            Tuple.Create(form.TextBoxTrainingsSettings, form.CheckBoxTrainingunlocked), Tuple.Create(form.TextBoxStadiumSettings, form.CheckBoxStadiumunlocked),
+            Tuple.Create(form.TextBoxBallSettings, form.CheckBoxBallumunlocked)}
+
+        For Each switch In switches
+            switch.Item2.Checked = True
+            switch.Item1.Text = ""
+            Assert.False(switch.Item2.Checked, switch.Item1.Name)
+        Next
+    End Sub
+
     Private Function Shown(form As CameraSettings) As String()
         Return {form.NumericUpDownHeight.Text, form.NumericUpDownNearSide.Text, form.NumericUpDownFarSide.Text, form.NumericUpDownCameraAngel.Text, form.NumericUpDownCameraModulator.Text}
     End Function

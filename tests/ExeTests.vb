@@ -69,6 +69,41 @@ Public MustInherit Class ExeTests
     End Sub
 
     <Fact>
+    Sub SaveThatStopsAtAnInvalidValueReleasesTheFiles()
+        Dim folder = Ui.NewFolder()
+        Dim exe = Files.MakeExe(folder, ExeLength, Bases)
+        Dim form = Open(exe, Ui.Pick(Files.MakeSystem(folder, SystemLength)))
+
+        form.TextBoxLiveBroadHeight.Text = ""
+        Assert.Throws(Of InvalidCastException)(Sub() SaveEntry(form).PerformClick())
+        File.Open(exe, FileMode.Open).Close()
+
+        form.TextBoxLiveBroadHeight.Text = "1"
+        form.TextBoxSYSMidRange.Text = "300"
+        Assert.Throws(Of OverflowException)(Sub() SaveEntry(form).PerformClick())
+        File.Open(Ui.TempSystemCopy(), FileMode.Open).Close()
+    End Sub
+
+    <Fact>
+    Sub OpenThatFailsReleasesTheFiles()
+        Dim folder = Ui.NewFolder()
+        Dim system = Files.MakeSystem(folder, SystemLength)
+        Ui.Reset()
+        Dim form = Ui.Main()
+
+        ' An exe shorter than the camera offsets.
+        Dim exe = Files.MakeExe(folder, 100, {})
+        Assert.Throws(Of EndOfStreamException)(Sub() Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Pick(exe)))
+        File.Open(exe, FileMode.Open).Close()
+
+        ' No data/temp folder for the decrypted copy; the next Ui.Main makes it again.
+        Directory.Delete(Path.GetDirectoryName(Ui.TempSystemCopy()), True)
+        exe = Files.MakeExe(folder, ExeLength, Bases)
+        Assert.Throws(Of DirectoryNotFoundException)(Sub() Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Pick(exe), Ui.Pick(system)))
+        File.Open(system, FileMode.Open).Close()
+    End Sub
+
+    <Fact>
     Sub CancellingTheExeDialogChangesNothing()
         Ui.Reset()
         Dim form = Ui.Main()
