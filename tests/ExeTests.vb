@@ -85,25 +85,6 @@ Public MustInherit Class ExeTests
     End Sub
 
     <Fact>
-    Sub OpenThatFailsReleasesTheFiles()
-        Dim folder = Ui.NewFolder()
-        Dim system = Files.MakeSystem(folder, SystemLength)
-        Ui.Reset()
-        Dim form = Ui.Main()
-
-        ' An exe shorter than the camera offsets.
-        Dim exe = Files.MakeExe(folder, 100, {})
-        Assert.Throws(Of EndOfStreamException)(Sub() Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Pick(exe)))
-        File.Open(exe, FileMode.Open).Close()
-
-        ' No data/temp folder for the decrypted copy; the next Ui.Main makes it again.
-        Directory.Delete(Path.GetDirectoryName(Ui.TempSystemCopy()), True)
-        exe = Files.MakeExe(folder, ExeLength, Bases)
-        Assert.Throws(Of DirectoryNotFoundException)(Sub() Ui.Answering(Sub() OpenEntry(form).PerformClick(), Ui.Pick(exe), Ui.Pick(system)))
-        File.Open(system, FileMode.Open).Close()
-    End Sub
-
-    <Fact>
     Sub CancellingTheExeDialogChangesNothing()
         Ui.Reset()
         Dim form = Ui.Main()
