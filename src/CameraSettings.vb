@@ -1,23 +1,6 @@
 Partial Public Class CameraSettings
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ToolStripMenuItemOpen140 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemSave140 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RELOADEDToolStripMenuItemRELOADED14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RELOADEDToolStripMenuItemSave14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CheckBoxEXE140cracked As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxEXE140org As System.Windows.Forms.CheckBox
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents TextBoxPfadSystem As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSMidRange As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSLong As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSWide As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSPitchSide As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSLiveBroad As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSVertical As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSPlayer As System.Windows.Forms.TextBox
-    Friend WithEvents TextBoxSYSBlimp As System.Windows.Forms.TextBox
-
     ''' <summary>
     ''' Application.Exit closes every open form of the application, not only this one.
     ''' </summary>

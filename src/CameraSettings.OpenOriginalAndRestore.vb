@@ -1,9 +1,6 @@
-Imports Microsoft.Win32
 Imports System.IO
-Imports System.Text
 
 Partial Public Class CameraSettings
-    Inherits System.Windows.Forms.Form
 
 
     ''' <summary>

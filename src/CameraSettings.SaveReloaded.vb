@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class CameraSettings
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Patches the game data file in place, then patches the temp system copy for the selected

@@ -2,7 +2,6 @@ Imports BinFileUtility
 Imports System.IO
 
 Partial Public Class CameraSettings
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Saves in three steps: it patches the data file in place, patches the temp system copy for

@@ -1,10 +1,7 @@
 Imports System.IO
 Imports BinFileUtility
-Imports System.Media
-Imports System.Text
 
 Partial Public Class CameraSettings
-    Inherits System.Windows.Forms.Form
 
 
     ''' <summary>
