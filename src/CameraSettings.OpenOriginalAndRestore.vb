@@ -408,7 +408,7 @@ Partial Public Class CameraSettings
 
     '---- PES2014 ---
 
-    Private Sub TextBoxAngleClose_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAngleWide.TextChanged
+    Private Sub TextBoxAngleWide_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAngleWide.TextChanged
         ' All three angle boxes feed one shared NumericUpDown. Only the box for the camera type
         ' currently shown in the combo box updates it. The match is an exact string comparison,
         ' including the "Camera Type: " prefix.
@@ -417,13 +417,13 @@ Partial Public Class CameraSettings
         End If
     End Sub
 
-    Private Sub TextBoxAngleMedium_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAngleBlimp.TextChanged
+    Private Sub TextBoxAngleBlimp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAngleBlimp.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Blimp" Then
             Me.NumericUpDownCameraAngel.Text = Me.TextBoxAngleBlimp.Text
         End If
     End Sub
 
-    Private Sub TextBoxAngleLong_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAnglePitch.TextChanged
+    Private Sub TextBoxAnglePitch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxAnglePitch.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Pitch Side" Then
             Me.NumericUpDownCameraAngel.Text = Me.TextBoxAnglePitch.Text
         End If
@@ -432,19 +432,19 @@ Partial Public Class CameraSettings
     ''' <summary>
     ''' Same scheme as the angle handlers, applied to the shared modulator control.
     ''' </summary>
-    Private Sub TextBoxModulatorClose_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorWide.TextChanged
+    Private Sub TextBoxModulatorWide_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorWide.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Wide" Then
             Me.NumericUpDownCameraModulator.Text = Me.TextBoxModulatorWide.Text
         End If
     End Sub
 
-    Private Sub TextBoxModulatorMedium_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorBlimp.TextChanged
+    Private Sub TextBoxModulatorBlimp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorBlimp.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Blimp" Then
             Me.NumericUpDownCameraModulator.Text = Me.TextBoxModulatorBlimp.Text
         End If
     End Sub
 
-    Private Sub TextBoxModulatorLong_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorPitch.TextChanged
+    Private Sub TextBoxModulatorPitch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxModulatorPitch.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Pitch Side" Then
             Me.NumericUpDownCameraModulator.Text = Me.TextBoxModulatorPitch.Text
         End If
@@ -584,7 +584,7 @@ Partial Public Class CameraSettings
         End If
     End Sub
 
-    Private Sub ToolStripOpenReloaded1_Click_1(sender As Object, e As EventArgs) Handles ToolStripOpenReloaded1.Click
+    Private Sub ToolStripOpenReloaded1_Click(sender As Object, e As EventArgs) Handles ToolStripOpenReloaded1.Click
 
     End Sub
 End Class

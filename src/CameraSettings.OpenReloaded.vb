@@ -459,7 +459,7 @@ Partial Public Class CameraSettings
     ''' optionally decrypts system.bin into a backup copy and switches the menus into the state for
     ''' an edited program file.
     ''' </summary>
-    Private Sub RELOADEDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RELOADEDToolStripMenuItemRELOADED11.Click
+    Private Sub RELOADEDToolStripMenuItemRELOADED11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RELOADEDToolStripMenuItemRELOADED11.Click
         Dim [OF] As New OpenFileDialog
         [OF].Filter = "Bin-File (pes2014.exe)|pes2014.exe"
         [OF].FileName = "pes2014.exe"

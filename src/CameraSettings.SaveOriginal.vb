@@ -259,7 +259,7 @@ Partial Public Class CameraSettings
         MessageBox.Show("Settings saved...", "Done...", MessageBoxButtons.OK)
     End Sub
 
-    Private Sub ToolStripSaveSaveSkidrow1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripSaveSkidrow1.Click
+    Private Sub ToolStripSaveSkidrow1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripSaveSkidrow1.Click
         ' skidrow
 
     End Sub
@@ -357,7 +357,7 @@ Partial Public Class CameraSettings
     ''' This opens the dialog modally on every change, including unchecking. It blocks until the
     ''' dialog closes. CheckBoxHiddenCameras does the same.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxImportPES2013Hidden.CheckedChanged
+    Private Sub CheckBoxImportPES2013Hidden_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxImportPES2013Hidden.CheckedChanged
         pes2013_hidden_Cameras.ShowDialog()
 
     End Sub
@@ -410,12 +410,9 @@ Partial Public Class CameraSettings
         TrackBarModulator.Value = NumericUpDownCameraModulator.Value
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxHiddenCameras.CheckedChanged
+    Private Sub CheckBoxHiddenCameras_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxHiddenCameras.CheckedChanged
         pes2013_hidden_Cameras.ShowDialog()
 
-    End Sub
-
-    Private Sub ToolStripOpen100Cracked1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripOpenReloaded1.Click
     End Sub
 
 End Class

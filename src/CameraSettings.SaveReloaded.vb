@@ -264,7 +264,7 @@ Partial Public Class CameraSettings
 
     End Sub
 
-    Private Sub RELOADEDToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles RELOADEDToolStripMenuItemRELOADED12.Click
+    Private Sub RELOADEDToolStripMenuItemRELOADED12_Click(sender As Object, e As EventArgs) Handles RELOADEDToolStripMenuItemRELOADED12.Click
 
     End Sub
 
@@ -288,15 +288,15 @@ Partial Public Class CameraSettings
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemOpen140.Click
+    Private Sub ToolStripMenuItemOpen140_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemOpen140.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemSave140.Click
+    Private Sub ToolStripMenuItemSave140_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemSave140.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles RELOADEDToolStripMenuItemRELOADED14.Click
+    Private Sub RELOADEDToolStripMenuItemRELOADED14_Click(sender As Object, e As EventArgs) Handles RELOADEDToolStripMenuItemRELOADED14.Click
 
     End Sub
 

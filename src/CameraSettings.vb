@@ -57,7 +57,7 @@ Partial Public Class CameraSettings
     ''' shown again when they are reselected. Indices 4 to 7 read back the stored text boxes that
     ''' ButtonAccept fills.
     ''' </summary>
-    Private Sub ComboBoxCameraType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxCamera.SelectedIndexChanged
+    Private Sub ComboBoxCamera_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxCamera.SelectedIndexChanged
         If ComboBoxCamera.SelectedIndex = 0 Then                                                            'Mid Range
             NumericUpDownHeight.Text = 10
             ' The near and modulator controls are hidden for indices 0 to 3 and shown again only
@@ -231,18 +231,18 @@ Partial Public Class CameraSettings
     ''' Keeps the editor in step with the Wide height box, but only while the combo text is exactly
     ''' "Camera Type: Wide".
     ''' </summary>
-    Private Sub TextBoxNormalCloseHeight_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalWideHeight.TextChanged
+    Private Sub TextBoxNormalWideHeight_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalWideHeight.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Wide" Then NumericUpDownHeight.Text = TextBoxNormalWideHeight.Text
     End Sub
 
     ''' <summary>
     ''' The same rule as the height box applies: only the Wide selection is mirrored.
     ''' </summary>
-    Private Sub TextBoxNormalCloseNear_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalwideNear.TextChanged
+    Private Sub TextBoxNormalwideNear_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalwideNear.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Wide" Then NumericUpDownNearSide.Text = TextBoxNormalwideNear.Text
     End Sub
 
-    Private Sub TextBoxNormalCloseFar_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalWideFar.TextChanged
+    Private Sub TextBoxNormalWideFar_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxNormalWideFar.TextChanged
         If ComboBoxCamera.Text = "Camera Type: Wide" Then NumericUpDownFarSide.Text = TextBoxNormalWideFar.Text
     End Sub
 
@@ -439,7 +439,7 @@ Partial Public Class CameraSettings
         LabelOffsideReplay.Text = "no Replay"
     End Sub
 
-    Private Sub TextBoxReplayDuring_TextChanged(sender As Object, e As EventArgs) Handles TextBoxBlurEffect.TextChanged
+    Private Sub TextBoxBlurEffect_TextChanged(sender As Object, e As EventArgs) Handles TextBoxBlurEffect.TextChanged
         ' Only 15 counts as on. Any other number, not just 233, shows the effect as off.
         If Val(TextBoxBlurEffect.Text) = 15 Then
             CheckBoxBlurEffect.Checked = True
