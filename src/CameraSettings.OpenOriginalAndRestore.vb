@@ -93,14 +93,14 @@ Partial Public Class CameraSettings
             ' Angles sit 24 bytes after the height byte of their record. Wide is 17890390 + 24 =
             ' 17890414.
             writer.BaseStream.Position = 17890414
-            Dim AngleClose As Byte = Me.TextBoxAngleWide.Text
-            writer.Write(AngleClose)
+            Dim AngleWide As Byte = Me.TextBoxAngleWide.Text
+            writer.Write(AngleWide)
             writer.BaseStream.Position = 17890566
-            Dim AngleMedium As Byte = Me.TextBoxAngleBlimp.Text
-            writer.Write(AngleMedium)
+            Dim AngleBlimp As Byte = Me.TextBoxAngleBlimp.Text
+            writer.Write(AngleBlimp)
             writer.BaseStream.Position = 17890490
-            Dim AngleFar As Byte = Me.TextBoxAnglePitch.Text
-            writer.Write(AngleFar)
+            Dim AnglePitch As Byte = Me.TextBoxAnglePitch.Text
+            writer.Write(AnglePitch)
             writer.BaseStream.Position = 17890338
             Dim AngleLong As Byte = Me.TextBoxAnglelLong.Text
             writer.Write(AngleLong)
@@ -125,14 +125,14 @@ Partial Public Class CameraSettings
 
             'Modulator
             writer.BaseStream.Position = 17890415
-            Dim ModulatorClose As Byte = Me.TextBoxModulatorWide.Text
-            writer.Write(ModulatorClose)
+            Dim ModulatorWide As Byte = Me.TextBoxModulatorWide.Text
+            writer.Write(ModulatorWide)
             writer.BaseStream.Position = 17890567
-            Dim ModulatorMedium As Byte = Me.TextBoxModulatorBlimp.Text
-            writer.Write(ModulatorMedium)
+            Dim ModulatorBlimp As Byte = Me.TextBoxModulatorBlimp.Text
+            writer.Write(ModulatorBlimp)
             writer.BaseStream.Position = 17890491
-            Dim ModulatorFar As Byte = Me.TextBoxModulatorPitch.Text
-            writer.Write(ModulatorFar)
+            Dim ModulatorPitch As Byte = Me.TextBoxModulatorPitch.Text
+            writer.Write(ModulatorPitch)
             writer.BaseStream.Position = 17890339
             Dim ModulatorLong As Byte = Me.TextBoxModulatorLong.Text
             writer.Write(ModulatorLong)
@@ -204,7 +204,6 @@ Partial Public Class CameraSettings
         If CheckBoxEXE100org.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl8 As Byte
 
                 ' If the list is empty, nothing is written, but the file is still opened and closed.
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
@@ -215,8 +214,7 @@ Partial Public Class CameraSettings
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17582226 + i * 1
                         ' The item text must convert to a byte value from 0 to 255.
-                        zahl8 = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl8)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -227,14 +225,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE110org.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17713626 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -245,14 +241,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE120org.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17710554 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -262,14 +256,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE130org.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17697938 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -279,14 +271,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE140org.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17747114 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -297,7 +287,6 @@ Partial Public Class CameraSettings
         If CheckBoxEXE100cracked1.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
@@ -306,8 +295,7 @@ Partial Public Class CameraSettings
                         ' original base. For example, 17713626 - 3072 = 17710554 and 17747114 - 3072 =
                         ' 17744042.
                         writer.BaseStream.Position = 17579154 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -318,14 +306,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE100cracked.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl8 As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17582226 + i * 1
-                        zahl8 = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl8)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -336,14 +322,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE110cracked.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17710554 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -353,14 +337,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE120cracked.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17707482 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -370,14 +352,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE130cracked.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17694866 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using
@@ -387,14 +367,12 @@ Partial Public Class CameraSettings
         If CheckBoxEXE140cracked.Checked = True Then
             Using writer As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
                 Dim i As Integer
-                Dim zahl As Byte
 
                 For j As Integer = 0 To ListBoxPES12OriginalCameras.Items.Count - 1
                     ListBoxPES12OriginalCameras.SetSelected(j, True)
                     For i = ListBoxPES12OriginalCameras.SelectedIndex() To ListBoxPES12OriginalCameras.SelectedIndex()
                         writer.BaseStream.Position = 17744042 + i * 1
-                        zahl = ListBoxPES12OriginalCameras.Text
-                        writer.Write(zahl)
+                        writer.Write(CByte(ListBoxPES12OriginalCameras.Text))
                     Next
                 Next
             End Using

@@ -25,16 +25,13 @@ Partial Public Class CameraSettings
             '##########################################################################################################################################
             ' Height  
             output.BaseStream.Position = &H10C497E
-            Dim Saver10 As Byte = CByte(TextBoxNormalWideHeight.Text)
-            output.Write(Saver10)
+            output.Write(CByte(TextBoxNormalWideHeight.Text))
 
             output.BaseStream.Position = &H10C4986
-            Dim Saver2 As Byte = CByte(TextBoxNormalwideNear.Text)
-            output.Write(Saver2)
+            output.Write(CByte(TextBoxNormalwideNear.Text))
 
             output.BaseStream.Position = &H10C498B
-            Dim Saver3 As Byte = CByte(TextBoxNormalWideFar.Text)
-            output.Write(Saver3)
+            output.Write(CByte(TextBoxNormalWideFar.Text))
 
             '##########################################################################################################################################
             ' BLIMP 
@@ -44,16 +41,13 @@ Partial Public Class CameraSettings
             output.BaseStream.Position = &H10C4A16
             ' The Blimp block follows the same spacing: Height at &H10C4A16, Near at &H10C4A1E, Far at
             ' &H10C4A23.
-            Dim Saver44 As Byte = CByte(TextBoxNormalBlimpHeight.Text)
-            output.Write(Saver44)
+            output.Write(CByte(TextBoxNormalBlimpHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C4A1E
-            Dim Saver45 As Byte = CByte(TextBoxNormalBlimpNear.Text)
-            output.Write(Saver45)
+            output.Write(CByte(TextBoxNormalBlimpNear.Text))
             ' Far
             output.BaseStream.Position = &H10C4A23
-            Dim Saver46 As Byte = CByte(TextBoxNormalBlimpFar.Text)
-            output.Write(Saver46)
+            output.Write(CByte(TextBoxNormalBlimpFar.Text))
 
             '##########################################################################################################################################
             ' Pitch 
@@ -61,16 +55,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C49CA
-            Dim Saver19 As Byte = CByte(TextBoxPitchHeight.Text)
-            output.Write(Saver19)
+            output.Write(CByte(TextBoxPitchHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C49D2
-            Dim Saver17 As Byte = CByte(TextBoxPitchNear.Text)
-            output.Write(Saver17)
+            output.Write(CByte(TextBoxPitchNear.Text))
             ' Far
             output.BaseStream.Position = &H10C49D7
-            Dim Saver18 As Byte = CByte(TextBoxPitchFar.Text)
-            output.Write(Saver18)
+            output.Write(CByte(TextBoxPitchFar.Text))
 
             '##########################################################################################################################################
             ' VERTICALWIDE 
@@ -78,16 +69,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C4C76
-            Dim Saver29 As Byte = CByte(TextBoxVertWideHeight.Text)
-            output.Write(Saver29)
+            output.Write(CByte(TextBoxVertWideHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C4C7E
-            Dim Saver30 As Byte = CByte(TextBoxVertWideNear.Text)
-            output.Write(Saver30)
+            output.Write(CByte(TextBoxVertWideNear.Text))
             ' Far
             output.BaseStream.Position = &H10C4C83
-            Dim Saver31 As Byte = CByte(TextBoxVertWideFar.Text)
-            output.Write(Saver31)
+            output.Write(CByte(TextBoxVertWideFar.Text))
 
             '##########################################################################################################################################
             ' PLAB 
@@ -95,16 +83,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C4CC2
-            Dim Saver23 As Byte = CByte(TextBoxPlayHeight.Text)
-            output.Write(Saver23)
+            output.Write(CByte(TextBoxPlayHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C4CCA
-            Dim Saver24 As Byte = CByte(TextBoxPlayNear.Text)
-            output.Write(Saver24)
+            output.Write(CByte(TextBoxPlayNear.Text))
             ' Far
             output.BaseStream.Position = &H10C4CCF
-            Dim Saver25 As Byte = CByte(TextBoxPlayFar.Text)
-            output.Write(Saver25)
+            output.Write(CByte(TextBoxPlayFar.Text))
 
             '##########################################################################################################################################
             ' LIVEBROAD 
@@ -112,16 +97,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C4AFA
-            Dim Saver1 As Byte = CByte(TextBoxLiveBroadHeight.Text)
-            output.Write(Saver1)
+            output.Write(CByte(TextBoxLiveBroadHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C4B02
-            Dim Saver13 As Byte = CByte(TextBoxLiveBroadNear.Text)
-            output.Write(Saver13)
+            output.Write(CByte(TextBoxLiveBroadNear.Text))
             ' Far
             output.BaseStream.Position = &H10C4B07
-            Dim Saver14 As Byte = CByte(TextBoxLiveBroadFar.Text)
-            output.Write(Saver14)
+            output.Write(CByte(TextBoxLiveBroadFar.Text))
 
             '##########################################################################################################################################
             ' MIDRANGE 
@@ -129,16 +111,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C48E6
-            Dim Saver4 As Byte = CByte(TextBoxMidRangeHeight.Text)
-            output.Write(Saver4)
+            output.Write(CByte(TextBoxMidRangeHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C48EE
-            Dim Saver5 As Byte = CByte(TextBoxMidRangeNear.Text)
-            output.Write(Saver5)
+            output.Write(CByte(TextBoxMidRangeNear.Text))
             ' Far
             output.BaseStream.Position = &H10C48F3
-            Dim Saver6 As Byte = CByte(TextBoxMidRangeFar.Text)
-            output.Write(Saver6)
+            output.Write(CByte(TextBoxMidRangeFar.Text))
 
             '##########################################################################################################################################
             ' Long 
@@ -146,16 +125,13 @@ Partial Public Class CameraSettings
 
             ' Height 
             output.BaseStream.Position = &H10C4932
-            Dim Saver7 As Byte = CByte(TextBoxLongHeight.Text)
-            output.Write(Saver7)
+            output.Write(CByte(TextBoxLongHeight.Text))
             ' Near
             output.BaseStream.Position = &H10C493A
-            Dim Saver8 As Byte = CByte(TextBoxLongNear.Text)
-            output.Write(Saver8)
+            output.Write(CByte(TextBoxLongNear.Text))
             ' Far
             output.BaseStream.Position = &H10C493F
-            Dim Saver9 As Byte = CByte(TextBoxLongFar.Text)
-            output.Write(Saver9)
+            output.Write(CByte(TextBoxLongFar.Text))
 
             '##########################################################################################################################################
             ' Angle Pitch 
@@ -163,64 +139,56 @@ Partial Public Class CameraSettings
 
             output.BaseStream.Position = &H10C49E2
             ' Angle is one byte at Height + &H18, so Pitch Angle is at &H10C49CA + &H18 = &H10C49E2.
-            Dim Saver11 As Byte = CByte(TextBoxAnglePitch.Text)
-            output.Write(Saver11)
+            output.Write(CByte(TextBoxAnglePitch.Text))
 
             '##########################################################################################################################################
             ' Angle Wide 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4996
-            Dim Saver21 As Byte = CByte(TextBoxAngleWide.Text)
-            output.Write(Saver21)
+            output.Write(CByte(TextBoxAngleWide.Text))
 
             '##########################################################################################################################################
             ' Angle Long 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C494A
-            Dim Saver33 As Byte = CByte(TextBoxAnglelLong.Text)
-            output.Write(Saver33)
+            output.Write(CByte(TextBoxAnglelLong.Text))
 
             '##########################################################################################################################################
             ' Angle Midrange 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C48FE
-            Dim Saver41 As Byte = CByte(TextBoxAngleMidRange.Text)
-            output.Write(Saver41)
+            output.Write(CByte(TextBoxAngleMidRange.Text))
 
             '##########################################################################################################################################
             ' Angle LiveBroad 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4B12
-            Dim Saver51 As Byte = CByte(TextBoxAngleLiveBroad.Text)
-            output.Write(Saver51)
+            output.Write(CByte(TextBoxAngleLiveBroad.Text))
 
             '##########################################################################################################################################
             ' Angle Blimp 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4A2E
-            Dim Saver61 As Byte = CByte(TextBoxAngleBlimp.Text)
-            output.Write(Saver61)
+            output.Write(CByte(TextBoxAngleBlimp.Text))
 
             '##########################################################################################################################################
             ' Angle Vertiwide 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4C8E
-            Dim Saver71 As Byte = CByte(TextBoxAngleVertiWide.Text)
-            output.Write(Saver71)
+            output.Write(CByte(TextBoxAngleVertiWide.Text))
 
             '##########################################################################################################################################
             ' Angle Player 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4CDA
-            Dim Saver81 As Byte = CByte(TextBoxAnglePlayer.Text)
-            output.Write(Saver81)
+            output.Write(CByte(TextBoxAnglePlayer.Text))
 
             '##########################################################################################################################################
             ' Modulator Pitch 
@@ -229,64 +197,56 @@ Partial Public Class CameraSettings
             output.BaseStream.Position = &H10C49E3
             ' Modulator is the byte right after Angle, so Pitch Modulator is at &H10C49E2 + 1 =
             ' &H10C49E3.
-            Dim Saver12 As Byte = CByte(TextBoxModulatorPitch.Text)
-            output.Write(Saver12)
+            output.Write(CByte(TextBoxModulatorPitch.Text))
 
             '##########################################################################################################################################
             ' Modulator Wide 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4997
-            Dim Saver22 As Byte = CByte(TextBoxModulatorWide.Text)
-            output.Write(Saver22)
+            output.Write(CByte(TextBoxModulatorWide.Text))
 
             '##########################################################################################################################################
             ' Modulator Long 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C494B
-            Dim Saver32 As Byte = CByte(TextBoxModulatorLong.Text)
-            output.Write(Saver32)
+            output.Write(CByte(TextBoxModulatorLong.Text))
 
             '##########################################################################################################################################
             ' Modulator Midrange 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C48FF
-            Dim Saver42 As Byte = CByte(TextBoxModulatorMidRange.Text)
-            output.Write(Saver42)
+            output.Write(CByte(TextBoxModulatorMidRange.Text))
 
             '##########################################################################################################################################
             ' Modulator LiveBroad 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4B13
-            Dim Saver52 As Byte = CByte(TextBoxModulatorLiveBroad.Text)
-            output.Write(Saver52)
+            output.Write(CByte(TextBoxModulatorLiveBroad.Text))
 
             '##########################################################################################################################################
             ' Modulator Blimp 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4A2F
-            Dim Saver62 As Byte = CByte(TextBoxModulatorBlimp.Text)
-            output.Write(Saver62)
+            output.Write(CByte(TextBoxModulatorBlimp.Text))
 
             '##########################################################################################################################################
             ' Modulator Vertiwide 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4C8F
-            Dim Saver72 As Byte = CByte(TextBoxModulatorVertiWide.Text)
-            output.Write(Saver72)
+            output.Write(CByte(TextBoxModulatorVertiWide.Text))
 
             '##########################################################################################################################################
             ' Modulator Player 
             '##########################################################################################################################################
 
             output.BaseStream.Position = &H10C4CDB
-            Dim Saver82 As Byte = CByte(TextBoxModulatorPlayer.Text)
-            output.Write(Saver82)
+            output.Write(CByte(TextBoxModulatorPlayer.Text))
 
             ' File.Open with only a mode opens the file with no sharing. This writer must be closed
             ' before any of the blocks below call File.Open on the same path again, or that second
@@ -311,12 +271,10 @@ Partial Public Class CameraSettings
                 For j As Integer = 0 To ListBoxPES2013HiddenClose.Items.Count - 1
                     ListBoxPES2013HiddenClose.SetSelected(j, True)
                     For i As Integer = ListBoxPES2013HiddenClose.SelectedIndex To ListBoxPES2013HiddenClose.SelectedIndex
-                        Dim Saver As Byte
                         ' The Close list starts at &H10C492C. This is &H6 bytes below the Long Height
                         ' offset at &H10C4932, so a list of 7 or more items reaches that Height byte.
                         output4.BaseStream.Position = &H10C492C + i * 1
-                        Saver = CByte(ListBoxPES2013HiddenClose.Text)
-                        output4.Write(Saver)
+                        output4.Write(CByte(ListBoxPES2013HiddenClose.Text))
                     Next
                 Next
 
@@ -335,13 +293,11 @@ Partial Public Class CameraSettings
                 For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingWide.Items.Count - 1
                     ListBoxPES2013HiddenBroadcastingWide.SetSelected(j, True)
                     For i As Integer = ListBoxPES2013HiddenBroadcastingWide.SelectedIndex To ListBoxPES2013HiddenBroadcastingWide.SelectedIndex
-                        Dim Saver As Byte
                         ' Item k is written to &H10C4AF4 + k. This is &H6 bytes below the LiveBroad
                         ' Height offset at &H10C4AFA, so a list of 7 or more items reaches that Height
                         ' byte.
                         output3.BaseStream.Position = &H10C4AF4 + i * 1
-                        Saver = CByte(ListBoxPES2013HiddenBroadcastingWide.Text)
-                        output3.Write(Saver)
+                        output3.Write(CByte(ListBoxPES2013HiddenBroadcastingWide.Text))
                     Next
                 Next
 
@@ -359,10 +315,8 @@ Partial Public Class CameraSettings
                 For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingLong.Items.Count - 1
                     ListBoxPES2013HiddenBroadcastingLong.SetSelected(j, True)
                     For i As Integer = ListBoxPES2013HiddenBroadcastingLong.SelectedIndex To ListBoxPES2013HiddenBroadcastingLong.SelectedIndex
-                        Dim Saver As Byte
                         output2.BaseStream.Position = &H10C4AF4 + i * 1
-                        Saver = CByte(ListBoxPES2013HiddenBroadcastingLong.Text)
-                        output2.Write(Saver)
+                        output2.Write(CByte(ListBoxPES2013HiddenBroadcastingLong.Text))
                     Next
                 Next
 
@@ -380,10 +334,8 @@ Partial Public Class CameraSettings
                 For j As Integer = 0 To ListBoxPES2013HiddenBroadcastingClose.Items.Count - 1
                     ListBoxPES2013HiddenBroadcastingClose.SetSelected(j, True)
                     For i As Integer = ListBoxPES2013HiddenBroadcastingClose.SelectedIndex To ListBoxPES2013HiddenBroadcastingClose.SelectedIndex
-                        Dim Saver As Byte
                         output24.BaseStream.Position = &H10C4AF4 + i * 1
-                        Saver = CByte(ListBoxPES2013HiddenBroadcastingClose.Text)
-                        output24.Write(Saver)
+                        output24.Write(CByte(ListBoxPES2013HiddenBroadcastingClose.Text))
                     Next
                 Next
 
@@ -403,10 +355,8 @@ Partial Public Class CameraSettings
                 For z As Integer = 0 To ListBoxPES2013HiddenFront.Items.Count - 1
                     ListBoxPES2013HiddenFront.SetSelected(z, True)
                     For v As Integer = ListBoxPES2013HiddenFront.SelectedIndex To ListBoxPES2013HiddenFront.SelectedIndex
-                        Dim Saver As Byte
                         output5.BaseStream.Position = &H10C4CBC + v * 1
-                        Saver = CByte(ListBoxPES2013HiddenFront.Text)
-                        output5.Write(Saver)
+                        output5.Write(CByte(ListBoxPES2013HiddenFront.Text))
                     Next
                 Next
 
@@ -426,10 +376,8 @@ Partial Public Class CameraSettings
                 For z As Integer = 0 To ListBoxPES2013HiddenVerticalFar.Items.Count - 1
                     ListBoxPES2013HiddenVerticalFar.SetSelected(z, True)
                     For v As Integer = ListBoxPES2013HiddenVerticalFar.SelectedIndex To ListBoxPES2013HiddenVerticalFar.SelectedIndex
-                        Dim Saver As Byte
                         output11.BaseStream.Position = &H10C4C70 + v * 1
-                        Saver = CByte(ListBoxPES2013HiddenVerticalFar.Text)
-                        output11.Write(Saver)
+                        output11.Write(CByte(ListBoxPES2013HiddenVerticalFar.Text))
                     Next
                 Next
 

@@ -10,18 +10,6 @@ Partial Public Class CameraSettings
     ''' missing. It is deleted at the end, so a second save fails until the copy is back.
     ''' </summary>
     Private Sub ToolStripSave100Org_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSave100Org.Click
-        Dim liveBHigh_test As Byte
-        Dim liveBNear_test As Byte
-        Dim liveBFar_test As Byte
-        Dim playH_test As Byte
-        Dim playNear_test As Byte
-        Dim playFar_test As Byte
-        Dim vertWH_test As Byte
-        Dim vertWNear_test As Byte
-        Dim vertWFar_test As Byte
-        Dim blimpH_test As Byte
-        Dim blimpNear_test As Byte
-        Dim blimpFar_test As Byte
 
         Using Binaryout As New BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
             ' Each camera group keeps five bytes at fixed gaps from its height byte: near +8, far +13,
@@ -31,97 +19,69 @@ Partial Public Class CameraSettings
             ' CByte throws OverflowException for values outside 0 to 255 and InvalidCastException for
             ' text that is not numeric. It rounds fractions to the nearest even number, so "2.5"
             ' becomes 2. If it throws, the bytes written before it stay in the file.
-            liveBHigh_test = CByte(TextBoxLiveBroadHeight.Text)
-            Binaryout.Write(liveBHigh_test)
+            Binaryout.Write(CByte(TextBoxLiveBroadHeight.Text))
 
             Binaryout.BaseStream.Position = 29386258
-            liveBNear_test = CByte(TextBoxLiveBroadNear.Text)
-            Binaryout.Write(liveBNear_test)
+            Binaryout.Write(CByte(TextBoxLiveBroadNear.Text))
 
             Binaryout.BaseStream.Position = 29386263
-            liveBFar_test = CByte(TextBoxLiveBroadFar.Text)
-            Binaryout.Write(liveBFar_test)
+            Binaryout.Write(CByte(TextBoxLiveBroadFar.Text))
 
             ' The vertical-wide group starts at 24254074 and the player group at 24254110, 36 bytes
             ' later, with the same internal gaps.
             Binaryout.BaseStream.Position = 24254074
-            vertWH_test = CByte(TextBoxVertWideHeight.Text)
-            Binaryout.Write(vertWH_test)
+            Binaryout.Write(CByte(TextBoxVertWideHeight.Text))
 
             Binaryout.BaseStream.Position = 24254082
-            vertWNear_test = CByte(TextBoxVertWideNear.Text)
-            Binaryout.Write(vertWNear_test)
+            Binaryout.Write(CByte(TextBoxVertWideNear.Text))
 
             Binaryout.BaseStream.Position = 24254087
-            vertWFar_test = CByte(TextBoxVertWideFar.Text)
-            Binaryout.Write(vertWFar_test)
+            Binaryout.Write(CByte(TextBoxVertWideFar.Text))
 
             Binaryout.BaseStream.Position = 24254110
-            playH_test = CByte(TextBoxPlayHeight.Text)
-            Binaryout.Write(playH_test)
+            Binaryout.Write(CByte(TextBoxPlayHeight.Text))
 
             Binaryout.BaseStream.Position = 24254118
-            playNear_test = CByte(TextBoxPlayNear.Text)
-            Binaryout.Write(playNear_test)
+            Binaryout.Write(CByte(TextBoxPlayNear.Text))
 
             Binaryout.BaseStream.Position = 24254123
-            playFar_test = CByte(TextBoxPlayFar.Text)
-            Binaryout.Write(playFar_test)
+            Binaryout.Write(CByte(TextBoxPlayFar.Text))
 
             ' The blimp group starts 876 bytes after the player group: 24254986 minus 24254110.
             Binaryout.BaseStream.Position = 24254986
-            blimpH_test = CByte(TextBoxNormalBlimpHeight.Text)
-            Binaryout.Write(blimpH_test)
+            Binaryout.Write(CByte(TextBoxNormalBlimpHeight.Text))
 
             Binaryout.BaseStream.Position = 24254994
-            blimpNear_test = CByte(TextBoxNormalBlimpNear.Text)
-            Binaryout.Write(blimpNear_test)
+            Binaryout.Write(CByte(TextBoxNormalBlimpNear.Text))
 
             Binaryout.BaseStream.Position = 24254999
-            blimpFar_test = CByte(TextBoxNormalBlimpFar.Text)
-            Binaryout.Write(blimpFar_test)
+            Binaryout.Write(CByte(TextBoxNormalBlimpFar.Text))
 
-            ' Despite the variable name, this is the live-broadcast angle, at 29386250 + 24.
-            Dim blimpAngle_test As Byte
+            ' The live-broadcast angle is at 29386250 + 24.
             Binaryout.BaseStream.Position = 29386274
-            blimpAngle_test = CByte(TextBoxAngleLiveBroad.Text)
-            Binaryout.Write(blimpAngle_test)
+            Binaryout.Write(CByte(TextBoxAngleLiveBroad.Text))
 
-            Dim vertWAngle_test As Byte
             Binaryout.BaseStream.Position = 24254098
-            vertWAngle_test = CByte(TextBoxAngleVertiWide.Text)
-            Binaryout.Write(vertWAngle_test)
+            Binaryout.Write(CByte(TextBoxAngleVertiWide.Text))
 
-            Dim playAngle_test As Byte
             Binaryout.BaseStream.Position = 24254134
-            playAngle_test = CByte(TextBoxAnglePlayer.Text)
-            Binaryout.Write(playAngle_test)
+            Binaryout.Write(CByte(TextBoxAnglePlayer.Text))
 
-            Dim blimpAngle1_test As Byte
             Binaryout.BaseStream.Position = 24255010
-            blimpAngle1_test = CByte(TextBoxAngleBlimp.Text)
-            Binaryout.Write(blimpAngle1_test)
+            Binaryout.Write(CByte(TextBoxAngleBlimp.Text))
 
-            ' Despite the variable name, this is the live-broadcast modulator, at 29386250 + 25.
-            Dim blimpModu_test As Byte
+            ' The live-broadcast modulator is at 29386250 + 25.
             Binaryout.BaseStream.Position = 29386275
-            blimpModu_test = CByte(TextBoxModulatorLiveBroad.Text)
-            Binaryout.Write(blimpModu_test)
+            Binaryout.Write(CByte(TextBoxModulatorLiveBroad.Text))
 
-            Dim vertWModu_test As Byte
             Binaryout.BaseStream.Position = 24254099
-            vertWModu_test = CByte(TextBoxModulatorVertiWide.Text)
-            Binaryout.Write(vertWModu_test)
+            Binaryout.Write(CByte(TextBoxModulatorVertiWide.Text))
 
-            Dim playModu_test As Byte
             Binaryout.BaseStream.Position = 24254135
-            playModu_test = CByte(TextBoxModulatorPlayer.Text)
-            Binaryout.Write(playModu_test)
+            Binaryout.Write(CByte(TextBoxModulatorPlayer.Text))
 
-            Dim blimpModu1_test As Byte
             Binaryout.BaseStream.Position = 24255011
-            blimpModu1_test = CByte(TextBoxModulatorBlimp.Text)
-            Binaryout.Write(blimpModu1_test)
+            Binaryout.Write(CByte(TextBoxModulatorBlimp.Text))
             ' Closing flushes the buffered bytes to disk before the system file is handled.
         End Using
 
@@ -132,120 +92,79 @@ Partial Public Class CameraSettings
 
             'Midrange
             If ComboBoxCamera.SelectedIndex = 0 Then
-                Dim midrange_test As Byte
-                Dim midFar_test As Byte
-                Dim midHigh_test As Byte
-                Dim midAngle_test As Byte
 
                 ' The order is 196270 for the SYS value, 196272 for far, 196273 for height and 196274
                 ' for angle. Indices 0 to 3 all use this same layout.
                 Binaryout1.BaseStream.Position = 196270
-                midrange_test = CByte(TextBoxSYSMidRange.Text)
-                Binaryout1.Write(midrange_test)
+                Binaryout1.Write(CByte(TextBoxSYSMidRange.Text))
 
                 Binaryout1.BaseStream.Position = 196272
-                midFar_test = CByte(TextBoxMidRangeFar.Text)
-                Binaryout1.Write(midFar_test)
+                Binaryout1.Write(CByte(TextBoxMidRangeFar.Text))
 
                 Binaryout1.BaseStream.Position = 196273
-                midHigh_test = CByte(TextBoxMidRangeHeight.Text)
-                Binaryout1.Write(midHigh_test)
+                Binaryout1.Write(CByte(TextBoxMidRangeHeight.Text))
 
                 Binaryout1.BaseStream.Position = 196274
-                midAngle_test = CByte(TextBoxAngleMidRange.Text)
-                Binaryout1.Write(midAngle_test)
+                Binaryout1.Write(CByte(TextBoxAngleMidRange.Text))
             End If
             'Long
             If ComboBoxCamera.SelectedIndex = 1 Then
-                Dim long_test As Byte
-                Dim longFar_test As Byte
-                Dim longHigh_test As Byte
-                Dim longAngle_test As Byte
                 Binaryout1.BaseStream.Position = 196270
-                long_test = CByte(TextBoxSYSLong.Text)
-                Binaryout1.Write(long_test)
+                Binaryout1.Write(CByte(TextBoxSYSLong.Text))
                 Binaryout1.BaseStream.Position = 196272
-                longFar_test = CByte(TextBoxLongFar.Text)
-                Binaryout1.Write(longFar_test)
+                Binaryout1.Write(CByte(TextBoxLongFar.Text))
                 Binaryout1.BaseStream.Position = 196273
-                longHigh_test = CByte(TextBoxLongHeight.Text)
-                Binaryout1.Write(longHigh_test)
+                Binaryout1.Write(CByte(TextBoxLongHeight.Text))
                 Binaryout1.BaseStream.Position = 196274
-                longAngle_test = CByte(TextBoxAnglelLong.Text)
-                Binaryout1.Write(longAngle_test)
+                Binaryout1.Write(CByte(TextBoxAnglelLong.Text))
             End If
             'Wide
             If ComboBoxCamera.SelectedIndex = 2 Then
-                Dim wide_test As Byte
-                Dim wideFar_test As Byte
-                Dim wideHigh_test As Byte
-                Dim wideAngle_test As Byte
                 Binaryout1.BaseStream.Position = 196270
-                wide_test = CByte(TextBoxSYSWide.Text)
-                Binaryout1.Write(wide_test)
+                Binaryout1.Write(CByte(TextBoxSYSWide.Text))
                 Binaryout1.BaseStream.Position = 196272
-                wideFar_test = CByte(TextBoxNormalWideFar.Text)
-                Binaryout1.Write(wideFar_test)
+                Binaryout1.Write(CByte(TextBoxNormalWideFar.Text))
                 Binaryout1.BaseStream.Position = 196273
-                wideHigh_test = CByte(TextBoxNormalWideHeight.Text)
-                Binaryout1.Write(wideHigh_test)
+                Binaryout1.Write(CByte(TextBoxNormalWideHeight.Text))
                 Binaryout1.BaseStream.Position = 196274
-                wideAngle_test = CByte(TextBoxAngleWide.Text)
-                Binaryout1.Write(wideAngle_test)
+                Binaryout1.Write(CByte(TextBoxAngleWide.Text))
             End If
             'Pitch Side
             If ComboBoxCamera.SelectedIndex = 3 Then
-                Dim pitch_test As Byte
-                Dim pitchFar_test As Byte
-                Dim pitchHigh_test As Byte
-                Dim pitchAngle_test As Byte
                 Binaryout1.BaseStream.Position = 196270
-                pitch_test = CByte(TextBoxSYSPitchSide.Text)
-                Binaryout1.Write(pitch_test)
+                Binaryout1.Write(CByte(TextBoxSYSPitchSide.Text))
                 Binaryout1.BaseStream.Position = 196272
-                pitchFar_test = CByte(TextBoxPitchFar.Text)
-                Binaryout1.Write(pitchFar_test)
+                Binaryout1.Write(CByte(TextBoxPitchFar.Text))
                 Binaryout1.BaseStream.Position = 196273
-                pitchHigh_test = CByte(TextBoxPitchHeight.Text)
-                Binaryout1.Write(pitchHigh_test)
+                Binaryout1.Write(CByte(TextBoxPitchHeight.Text))
                 Binaryout1.BaseStream.Position = 196274
-                pitchAngle_test = CByte(TextBoxAnglePitch.Text)
-                Binaryout1.Write(pitchAngle_test)
+                Binaryout1.Write(CByte(TextBoxAnglePitch.Text))
             End If
             'Live Broadcast
             If ComboBoxCamera.SelectedIndex = 4 Then
                 ' Indices 4 to 7 write only 196270. Far, height and angle keep whatever the temp copy
                 ' already holds.
-                Dim liveBroad_test As Byte
                 Binaryout1.BaseStream.Position = 196270
-                liveBroad_test = CByte(TextBoxSYSLiveBroad.Text)
-                Binaryout1.Write(liveBroad_test)
+                Binaryout1.Write(CByte(TextBoxSYSLiveBroad.Text))
 
             End If
 
             'Verti Wide
             If ComboBoxCamera.SelectedIndex = 5 Then
-                Dim VertiWide_test As Byte
                 Binaryout1.BaseStream.Position = 196270
-                VertiWide_test = CByte(TextBoxSYSVertical.Text)
-                Binaryout1.Write(VertiWide_test)
+                Binaryout1.Write(CByte(TextBoxSYSVertical.Text))
             End If
 
             'Player
             If ComboBoxCamera.SelectedIndex = 6 Then
-                Dim play_test1 As Byte
                 Binaryout1.BaseStream.Position = 196270
-                play_test1 = CByte(TextBoxSYSPlayer.Text)
-                Binaryout1.Write(play_test1)
+                Binaryout1.Write(CByte(TextBoxSYSPlayer.Text))
             End If
 
-            'Live Broadcast1
+            'Blimp
             If ComboBoxCamera.SelectedIndex = 7 Then
-                ' This writes the blimp SYS value, whatever the comment above says.
-                Dim liveB_test1 As Byte
                 Binaryout1.BaseStream.Position = 196270
-                liveB_test1 = CByte(TextBoxSYSBlimp.Text)
-                Binaryout1.Write(liveB_test1)
+                Binaryout1.Write(CByte(TextBoxSYSBlimp.Text))
             End If
 
         End Using

@@ -19,94 +19,74 @@ Partial Public Class CameraSettings
             ' CByte accepts only 0 to 255. Text that is not a number throws InvalidCastException, and
             ' a value outside that range throws OverflowException. Either one ends the handler at that
             ' field. Fractions round to even, so "2.5" becomes 2 and "3.5" becomes 4.
-            Dim zHeight1 = CByte(TextBoxLiveBroadHeight.Text)
-            Wr.Write(zHeight1)
+            Wr.Write(CByte(TextBoxLiveBroadHeight.Text))
 
             Wr.BaseStream.Position = &H1C05A12
-            Dim zNear1 = CByte(TextBoxLiveBroadNear.Text)
-            Wr.Write(zNear1)
+            Wr.Write(CByte(TextBoxLiveBroadNear.Text))
 
             Wr.BaseStream.Position = &H1C05A17
-            Dim zFar1 = CByte(TextBoxLiveBroadFar.Text)
-            Wr.Write(zFar1)
+            Wr.Write(CByte(TextBoxLiveBroadFar.Text))
 
             ' The same layout applies here: &H1720A7A+8 = &H1720A82 and &H1720A7A+&H0D = &H1720A87.
             Wr.BaseStream.Position = &H1720A7A
-            Dim zHeight2 = CByte(TextBoxVertWideHeight.Text)
-            Wr.Write(zHeight2)
+            Wr.Write(CByte(TextBoxVertWideHeight.Text))
 
             Wr.BaseStream.Position = &H1720A82
-            Dim zNear2 = CByte(TextBoxVertWideNear.Text)
-            Wr.Write(zNear2)
+            Wr.Write(CByte(TextBoxVertWideNear.Text))
 
             Wr.BaseStream.Position = &H1720A87
-            Dim zFar2 = CByte(TextBoxVertWideFar.Text)
-            Wr.Write(zFar2)
+            Wr.Write(CByte(TextBoxVertWideFar.Text))
 
             Wr.BaseStream.Position = &H1720A9E
-            Dim zHeight3 = CByte(TextBoxPlayHeight.Text)
-            Wr.Write(zHeight3)
+            Wr.Write(CByte(TextBoxPlayHeight.Text))
 
             Wr.BaseStream.Position = &H1720AA6
-            Dim zNear3 = CByte(TextBoxPlayNear.Text)
-            Wr.Write(zNear3)
+            Wr.Write(CByte(TextBoxPlayNear.Text))
 
             Wr.BaseStream.Position = &H1720AAB
-            Dim zFar3 = CByte(TextBoxPlayFar.Text)
-            Wr.Write(zFar3)
+            Wr.Write(CByte(TextBoxPlayFar.Text))
 
             Wr.BaseStream.Position = &H1720E0A
-            Dim zHeight4 = CByte(TextBoxNormalBlimpHeight.Text)
-            Wr.Write(zHeight4)
+            Wr.Write(CByte(TextBoxNormalBlimpHeight.Text))
 
             Wr.BaseStream.Position = &H1720E12
-            Dim zNear4 = CByte(TextBoxNormalBlimpNear.Text)
-            Wr.Write(zNear4)
+            Wr.Write(CByte(TextBoxNormalBlimpNear.Text))
 
             Wr.BaseStream.Position = &H1720E17
-            Dim zFar4 = CByte(TextBoxNormalBlimpFar.Text)
-            Wr.Write(zFar4)
+            Wr.Write(CByte(TextBoxNormalBlimpFar.Text))
 
 
             ' The angle sits at height+&H18, for example &H1C05A0A+&H18 = &H1C05A22. The modulator is
             ' the byte right after the angle.
             Wr.BaseStream.Position = &H1C05A22                'Angle
-            Dim aAngle1 = CByte(TextBoxAngleLiveBroad.Text)
-            Wr.Write(aAngle1)
+            Wr.Write(CByte(TextBoxAngleLiveBroad.Text))
 
             Wr.BaseStream.Position = &H1720A92
-            Dim aAngle2 = CByte(TextBoxAngleVertiWide.Text)
-            Wr.Write(aAngle2)
+            Wr.Write(CByte(TextBoxAngleVertiWide.Text))
 
             Wr.BaseStream.Position = &H1720AB6
-            Dim aAngle3 = CByte(TextBoxAnglePlayer.Text)
-            Wr.Write(aAngle3)
+            Wr.Write(CByte(TextBoxAnglePlayer.Text))
 
             Wr.BaseStream.Position = &H1720E22
-            Dim aAngle4 = CByte(TextBoxAngleBlimp.Text)
-            Wr.Write(aAngle4)
+            Wr.Write(CByte(TextBoxAngleBlimp.Text))
 
 
             'Modulator 2014
 
             Wr.BaseStream.Position = &H1C05A23
             ' The modulator is written one byte after the angle, at &H1C05A22+1.
-            Dim m2 = CByte(TextBoxModulatorLiveBroad.Text)
-            Wr.Write(m2)
+            Wr.Write(CByte(TextBoxModulatorLiveBroad.Text))
             '-----------------'
 
 
             Wr.BaseStream.Position = &H1720A93
-            Dim m4 = CByte(TextBoxModulatorVertiWide.Text)
-            Wr.Write(m4)
+            Wr.Write(CByte(TextBoxModulatorVertiWide.Text))
 
             Wr.BaseStream.Position = &H1720AB7
-            Dim m5 = CByte(TextBoxModulatorPlayer.Text)
-            Wr.Write(m5)
+            Wr.Write(CByte(TextBoxModulatorPlayer.Text))
 
             Wr.BaseStream.Position = &H1720E23
-            Dim m3 = CByte(TextBoxModulatorBlimp.Text)
-            Wr.Write(m3)
+            Wr.Write(CByte(TextBoxModulatorBlimp.Text))
             '-----------------'
 
         End Using
@@ -119,82 +99,66 @@ Partial Public Class CameraSettings
             ' or an index above 7, nothing is patched, but the copy is still encrypted and saved.
             If ComboBoxCamera.SelectedIndex = 0 Then
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB01 = CByte(TextBoxSYSMidRange.Text)
-                Wr7.Write(zSYSB01)
+                Wr7.Write(CByte(TextBoxSYSMidRange.Text))
 
                 ' Far, height and angle sit at &H2FEB0 to &H2FEB2. &H2FEAF is never written.
                 Wr7.BaseStream.Position = &H2FEB0
-                Dim zZAR1 = CByte(TextBoxMidRangeFar.Text)
-                Wr7.Write(zZAR1)
+                Wr7.Write(CByte(TextBoxMidRangeFar.Text))
 
                 Wr7.BaseStream.Position = &H2FEB1
-                Dim zHZAR1 = CByte(TextBoxMidRangeHeight.Text)
-                Wr7.Write(zHZAR1)
+                Wr7.Write(CByte(TextBoxMidRangeHeight.Text))
 
 
                 Wr7.BaseStream.Position = &H2FEB2
-                Dim zAZAR1 = CByte(TextBoxAngleMidRange.Text)
-                Wr7.Write(zAZAR1)
+                Wr7.Write(CByte(TextBoxAngleMidRange.Text))
             End If
 
             If ComboBoxCamera.SelectedIndex = 1 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB02 = CByte(TextBoxSYSLong.Text)
-                Wr7.Write(zSYSB02)
+                Wr7.Write(CByte(TextBoxSYSLong.Text))
 
                 Wr7.BaseStream.Position = &H2FEB0
-                Dim zZAR2 = CByte(TextBoxLongFar.Text)
-                Wr7.Write(zZAR2)
+                Wr7.Write(CByte(TextBoxLongFar.Text))
 
                 Wr7.BaseStream.Position = &H2FEB1
-                Dim zHZAR2 = CByte(TextBoxLongHeight.Text)
-                Wr7.Write(zHZAR2)
+                Wr7.Write(CByte(TextBoxLongHeight.Text))
 
                 Wr7.BaseStream.Position = &H2FEB2
-                Dim zAZAR2 = CByte(TextBoxAnglelLong.Text)
-                Wr7.Write(zAZAR2)
+                Wr7.Write(CByte(TextBoxAnglelLong.Text))
 
             End If
 
             If ComboBoxCamera.SelectedIndex = 2 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB03 = CByte(TextBoxSYSWide.Text)
-                Wr7.Write(zSYSB03)
+                Wr7.Write(CByte(TextBoxSYSWide.Text))
 
                 Wr7.BaseStream.Position = &H2FEB0
-                Dim zZAR3 = CByte(TextBoxNormalWideFar.Text)
-                Wr7.Write(zZAR3)
+                Wr7.Write(CByte(TextBoxNormalWideFar.Text))
 
                 Wr7.BaseStream.Position = &H2FEB1
-                Dim zHZAR3 = CByte(TextBoxNormalWideHeight.Text)
-                Wr7.Write(zHZAR3)
+                Wr7.Write(CByte(TextBoxNormalWideHeight.Text))
 
                 Wr7.BaseStream.Position = &H2FEB2
-                Dim zAZAR3 = CByte(TextBoxAngleWide.Text)
-                Wr7.Write(zAZAR3)
+                Wr7.Write(CByte(TextBoxAngleWide.Text))
 
             End If
 
             If ComboBoxCamera.SelectedIndex = 3 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB04 = CByte(TextBoxSYSPitchSide.Text)
-                Wr7.Write(zSYSB04)
+                Wr7.Write(CByte(TextBoxSYSPitchSide.Text))
 
                 Wr7.BaseStream.Position = &H2FEB0
-                Dim zZAR4 = CByte(TextBoxPitchFar.Text)
-                Wr7.Write(zZAR4)
+                Wr7.Write(CByte(TextBoxPitchFar.Text))
 
                 Wr7.BaseStream.Position = &H2FEB1
-                Dim zHZAR4 = CByte(TextBoxPitchHeight.Text)
-                Wr7.Write(zHZAR4)
+                Wr7.Write(CByte(TextBoxPitchHeight.Text))
 
 
                 Wr7.BaseStream.Position = &H2FEB2
-                Dim zAZAR4 = CByte(TextBoxAnglePitch.Text)
-                Wr7.Write(zAZAR4)
+                Wr7.Write(CByte(TextBoxAnglePitch.Text))
 
 
             End If
@@ -204,16 +168,14 @@ Partial Public Class CameraSettings
             If ComboBoxCamera.SelectedIndex = 4 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB05 = CByte(TextBoxSYSLiveBroad.Text)
-                Wr7.Write(zSYSB05)
+                Wr7.Write(CByte(TextBoxSYSLiveBroad.Text))
 
 
             End If
             If ComboBoxCamera.SelectedIndex = 5 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB06 = CByte(TextBoxSYSVertical.Text)
-                Wr7.Write(zSYSB06)
+                Wr7.Write(CByte(TextBoxSYSVertical.Text))
 
 
             End If
@@ -221,8 +183,7 @@ Partial Public Class CameraSettings
             If ComboBoxCamera.SelectedIndex = 6 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB07 = CByte(TextBoxSYSPlayer.Text)
-                Wr7.Write(zSYSB07)
+                Wr7.Write(CByte(TextBoxSYSPlayer.Text))
 
 
             End If
@@ -230,8 +191,7 @@ Partial Public Class CameraSettings
             If ComboBoxCamera.SelectedIndex = 7 Then
 
                 Wr7.BaseStream.Position = &H2FEAE
-                Dim zSYSB08 = CByte(TextBoxSYSBlimp.Text)
-                Wr7.Write(zSYSB08)
+                Wr7.Write(CByte(TextBoxSYSBlimp.Text))
 
 
             End If
