@@ -144,12 +144,9 @@ Public Class pes2011_Cameras
         ' WriterMemory is reused: each camera block creates a new writer and closes it before the
         ' next block opens one.
         Dim WriterMemory As System.IO.BinaryWriter
-        ' int is declared here rather than in the loops, so it keeps the last index written after
-        ' each loop ends.
-        Dim int As Integer
-        ' effort holds one list entry after conversion, so every value written is a single byte in
-        ' the range 0 to 255.
-        Dim effort As Byte
+        ' offset is declared here rather than in the loops, so it keeps the last index written
+        ' after each loop ends.
+        Dim offset As Integer
 
 #Region "Import PES 2013 Close Camera"
 
@@ -173,20 +170,19 @@ Public Class pes2011_Cameras
                     ' Both bounds are the same SelectedIndex, so this loop runs exactly once. In a
                     ' single-selection list, SelectedIndex equals tmp right after SetSelected(tmp,
                     ' True).
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' &H1 is a one-byte stride, so entries are packed back to back. With three
                         ' entries, the bytes go to 17582607, 17582608 and 17582609. A position
                         ' past the end of the file makes the write extend the file rather than
                         ' fail.
-                        WriterMemory.BaseStream.Position = 17582607 + int * &H1
+                        WriterMemory.BaseStream.Position = 17582607 + offset * &H1
                         ' Text is the selected item's text. CByte throws InvalidCastException on
                         ' an empty or non-numeric string and OverflowException below 0 or above
                         ' 255. A fractional value rounds half to even, so "12.5" becomes 12.
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
                         ' Write(Byte) puts out exactly one byte. The next iteration sets Position
                         ' again, so the advance after writing is never relied on.
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 ' Closing here releases the unshared handle. Without it, the File.Open for the
@@ -200,13 +196,12 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
                         ' Base 17582379 is 17582303 (TV1) + 76; item 10 of the Medium list lands
                         ' at 17582389.
-                        WriterMemory.BaseStream.Position = 17582379 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582379 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -219,13 +214,12 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
                         ' Base 17582531 is TV1 + 228, and 76 bytes below this version's Close base
                         ' of 17582607.
-                        WriterMemory.BaseStream.Position = 17582531 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582531 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -238,12 +232,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
                         ' Base 17582455 is TV1 + 152.
-                        WriterMemory.BaseStream.Position = 17582455 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582455 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -255,12 +248,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' 17582303 is this version's TV1 base; every other offset in this block is
                         ' this value plus the spacing listed at the top of the method.
-                        WriterMemory.BaseStream.Position = 17582303 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582303 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -272,13 +264,12 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
                         ' Base 17582835 is TV1 + 532, so there are 228 bytes between Close's base
                         ' and this one.
-                        WriterMemory.BaseStream.Position = 17582835 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582835 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -289,12 +280,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
                         ' Base 17583215 is TV1 + 912.
-                        WriterMemory.BaseStream.Position = 17583215 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17583215 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -306,12 +296,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
                         ' Base 17583291 is TV1 + 988, the last of the eight offsets in this block.
-                        WriterMemory.BaseStream.Position = 17583291 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17583291 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -331,12 +320,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17713703 + 304.
-                        WriterMemory.BaseStream.Position = 17714007 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17714007 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -346,11 +334,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17713779 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17713779 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -362,11 +349,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17713931 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17713931 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -376,11 +362,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17713855 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17713855 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -390,11 +375,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Medium's 17713779 is 76 above it.
-                        WriterMemory.BaseStream.Position = 17713703 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17713703 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -404,11 +388,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17714235 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17714235 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -418,11 +401,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17714615 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17714615 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -432,12 +414,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
                         ' Player here is 17713703 + 988 = 17714691.
-                        WriterMemory.BaseStream.Position = 17714691 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17714691 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -456,12 +437,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17710631 + 304.
-                        WriterMemory.BaseStream.Position = 17710935 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710935 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -471,11 +451,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710707 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710707 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -487,11 +466,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710859 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710859 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -501,11 +479,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710783 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710783 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -515,12 +492,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; every other offset here keeps the same spacing
                         ' from it as in the first block.
-                        WriterMemory.BaseStream.Position = 17710631 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710631 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -530,11 +506,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711163 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711163 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -544,11 +519,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711543 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711543 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -558,11 +532,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711619 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711619 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -581,12 +554,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17698015 + 304.
-                        WriterMemory.BaseStream.Position = 17698319 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698319 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -596,11 +568,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17698091 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698091 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -612,11 +583,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17698243 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698243 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -626,11 +596,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17698167 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698167 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -640,11 +609,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Player at 17699003 is 988 above it.
-                        WriterMemory.BaseStream.Position = 17698015 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698015 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -654,11 +622,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17698547 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698547 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -668,11 +635,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17698927 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17698927 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -682,11 +648,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17699003 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17699003 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -705,12 +670,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17747191 + 304.
-                        WriterMemory.BaseStream.Position = 17747495 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747495 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -720,11 +684,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17747267 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747267 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -736,11 +699,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17747419 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747419 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -750,11 +712,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17747343 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747343 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -764,11 +725,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Vertical Wide at 17748103 is 912 above it.
-                        WriterMemory.BaseStream.Position = 17747191 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747191 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -778,11 +738,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17747723 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17747723 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -792,11 +751,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17748103 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17748103 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -806,11 +764,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17748179 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17748179 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -829,12 +786,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Same address as the Close write in the first block, 17582607.
-                        WriterMemory.BaseStream.Position = 17582607 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582607 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -844,11 +800,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17582379 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582379 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -860,11 +815,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17582531 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582531 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -874,11 +828,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17582455 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582455 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -888,10 +841,9 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
-                        WriterMemory.BaseStream.Position = 17582303 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                        WriterMemory.BaseStream.Position = 17582303 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -901,11 +853,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17582835 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17582835 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -915,11 +866,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17583215 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17583215 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -929,11 +879,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17583291 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17583291 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -953,12 +902,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17579231 + 304.
-                        WriterMemory.BaseStream.Position = 17579535 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579535 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -968,11 +916,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17579307 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579307 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -984,11 +931,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17579459 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579459 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -998,11 +944,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17579383 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579383 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1012,11 +957,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base, 17582303 - 3072.
-                        WriterMemory.BaseStream.Position = 17579231 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579231 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1026,11 +970,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17579763 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17579763 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1040,11 +983,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17580143 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17580143 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1054,11 +996,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17580219 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17580219 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1078,12 +1019,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17710631 + 304.
-                        WriterMemory.BaseStream.Position = 17710935 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710935 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1093,11 +1033,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710707 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710707 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1109,11 +1048,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710859 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710859 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1123,11 +1061,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17710783 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710783 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1137,11 +1074,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Medium is 76 above it at 17710707.
-                        WriterMemory.BaseStream.Position = 17710631 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17710631 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1151,11 +1087,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711163 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711163 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1165,11 +1100,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711543 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711543 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1179,11 +1113,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17711619 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17711619 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1204,12 +1137,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17707559 + 304.
-                        WriterMemory.BaseStream.Position = 17707863 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17707863 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1219,11 +1151,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17707635 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17707635 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1235,11 +1166,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17707787 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17707787 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1249,11 +1179,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17707711 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17707711 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1263,11 +1192,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Player at 17708547 is 988 above it.
-                        WriterMemory.BaseStream.Position = 17707559 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17707559 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1277,11 +1205,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17708091 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17708091 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1291,11 +1218,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17708471 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17708471 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1305,11 +1231,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17708547 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17708547 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1328,12 +1253,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17694943 + 304.
-                        WriterMemory.BaseStream.Position = 17695247 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695247 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1343,11 +1267,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695019 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695019 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1359,11 +1282,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695171 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695171 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1373,11 +1295,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695095 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695095 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1387,11 +1308,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; TV2 at 17695475 is 532 above it.
-                        WriterMemory.BaseStream.Position = 17694943 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17694943 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1401,11 +1321,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695475 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695475 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1415,11 +1334,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695855 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695855 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1429,11 +1347,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17695931 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17695931 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1452,12 +1369,11 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Close.Items.Count - 1
                     CameraSettings.ListBoxPES11Close.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Close.SelectedIndex To CameraSettings.ListBoxPES11Close.SelectedIndex
 
                         ' Close here is this block's TV1 base 17744119 + 304.
-                        WriterMemory.BaseStream.Position = 17744423 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Close.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744423 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Close.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1467,11 +1383,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Medium.Items.Count - 1
                     CameraSettings.ListBoxPES11Medium.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Medium.SelectedIndex To CameraSettings.ListBoxPES11Medium.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17744195 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Medium.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744195 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Medium.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1483,11 +1398,10 @@ Public Class pes2011_Cameras
 
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Long.Items.Count - 1
                     CameraSettings.ListBoxPES11Long.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Long.SelectedIndex To CameraSettings.ListBoxPES11Long.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17744347 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Long.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744347 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Long.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1497,11 +1411,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Wide.Items.Count - 1
                     CameraSettings.ListBoxPES11Wide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Wide.SelectedIndex To CameraSettings.ListBoxPES11Wide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17744271 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Wide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744271 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Wide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1511,11 +1424,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad1.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad1.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad1.SelectedIndex To CameraSettings.ListBoxPES11Broad1.SelectedIndex
                         ' This block's TV1 base; Wide at 17744271 is 152 above it.
-                        WriterMemory.BaseStream.Position = 17744119 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad1.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744119 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad1.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1525,11 +1437,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Broad2.Items.Count - 1
                     CameraSettings.ListBoxPES11Broad2.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Broad2.SelectedIndex To CameraSettings.ListBoxPES11Broad2.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17744651 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Broad2.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17744651 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Broad2.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1539,11 +1450,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11VerticalWide.Items.Count - 1
                     CameraSettings.ListBoxPES11VerticalWide.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11VerticalWide.SelectedIndex To CameraSettings.ListBoxPES11VerticalWide.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17745031 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11VerticalWide.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17745031 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11VerticalWide.Text))
                     Next
                 Next
                 WriterMemory.Close()
@@ -1553,11 +1463,10 @@ Public Class pes2011_Cameras
                 WriterMemory = New System.IO.BinaryWriter(System.IO.File.Open(CameraSettings.TextBoxPfad.Text, System.IO.FileMode.Open))
                 For tmp As Integer = 0 To CameraSettings.ListBoxPES11Player.Items.Count - 1
                     CameraSettings.ListBoxPES11Player.SetSelected(tmp, True)
-                    For int = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
+                    For offset = CameraSettings.ListBoxPES11Player.SelectedIndex To CameraSettings.ListBoxPES11Player.SelectedIndex
 
-                        WriterMemory.BaseStream.Position = 17745107 + int * &H1
-                        effort = CByte(CameraSettings.ListBoxPES11Player.Text)
-                        WriterMemory.Write(CType(effort, Byte))
+                        WriterMemory.BaseStream.Position = 17745107 + offset * &H1
+                        WriterMemory.Write(CByte(CameraSettings.ListBoxPES11Player.Text))
                     Next
                 Next
                 WriterMemory.Close()
