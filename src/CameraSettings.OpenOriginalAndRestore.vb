@@ -536,29 +536,29 @@ Partial Public Class CameraSettings
             End If
 
 
-        'Menü anpassen
-        Me.CheckBoxEXE100org.Checked = True
-        ' Only the save entry for the original executable stays enabled. The other open and save
-        ' entries are turned off, while the editing groups and the restore and backup entries are
-        ' turned on.
-        Me.ToolStripMenuItemSave110.Enabled = False
-        Me.OpenEXEOriginalToolStripMenuItem.Enabled = False
-        Me.OpenEXECrackedToolStripMenuItem.Enabled = False
-        Me.SaveEXEOriginalToolStripMenuItem.Enabled = True
-        Me.ToolStripMenuItemSave120.Enabled = False
-        Me.ToolStripMenuItemSave130.Enabled = False
-        Me.ToolStripMenuItemSave140.Enabled = False
-        Me.GroupBoxCameraTye.Enabled = True
-        Me.GroupBoxBlur.Enabled = True
-        Me.GroupBoxReplay.Enabled = True
-        Me.NumericUpDownCameraAngel.Enabled = True
+            'Menü anpassen
+            Me.CheckBoxEXE100org.Checked = True
+            ' Only the save entry for the original executable stays enabled. The other open and save
+            ' entries are turned off, while the editing groups and the restore and backup entries are
+            ' turned on.
+            Me.ToolStripMenuItemSave110.Enabled = False
+            Me.OpenEXEOriginalToolStripMenuItem.Enabled = False
+            Me.OpenEXECrackedToolStripMenuItem.Enabled = False
+            Me.SaveEXEOriginalToolStripMenuItem.Enabled = True
+            Me.ToolStripMenuItemSave120.Enabled = False
+            Me.ToolStripMenuItemSave130.Enabled = False
+            Me.ToolStripMenuItemSave140.Enabled = False
+            Me.GroupBoxCameraTye.Enabled = True
+            Me.GroupBoxBlur.Enabled = True
+            Me.GroupBoxReplay.Enabled = True
+            Me.NumericUpDownCameraAngel.Enabled = True
 
-        Me.RestorePES2012CameraToolStripMenuItem.Enabled = True
-        Me.BackupPES2012exeToolStripMenuItem.Enabled = True
+            Me.RestorePES2012CameraToolStripMenuItem.Enabled = True
+            Me.BackupPES2012exeToolStripMenuItem.Enabled = True
 
-        ' ListBoxBlurAUS must hold at least one item, or setting index 0 throws.
-        Me.ListBoxBlurAUS.SelectedIndex = 0
-        Me.lblLoadGame.Text = "pes2014 EXE loaded ..."
+            ' ListBoxBlurAUS must hold at least one item, or setting index 0 throws.
+            Me.ListBoxBlurAUS.SelectedIndex = 0
+            Me.lblLoadGame.Text = "pes2014 EXE loaded ..."
         End If
     End Sub
 

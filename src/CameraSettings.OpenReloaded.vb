@@ -537,39 +537,39 @@ Partial Public Class CameraSettings
             End If
 
 
-        CheckBoxEXE110cracked.Checked = True
+            CheckBoxEXE110cracked.Checked = True
 
-        '   Disable / Enable Buttons and Menus
-        ToolStripOpenSkidrow1.Enabled = False
-        ToolStripOpenReloaded1.Enabled = False
-        ToolStripSaveRealoaded1.Enabled = False
-        ToolStripSaveSkidrow1.Enabled = False
-        OpenEXEOriginalToolStripMenuItem.Enabled = False
-        OpenEXECrackedToolStripMenuItem.Enabled = False
-        SaveEXECrackedToolStripMenuItem.Enabled = True
-        ToolStripSaveRealoaded1.Enabled = False
+            '   Disable / Enable Buttons and Menus
+            ToolStripOpenSkidrow1.Enabled = False
+            ToolStripOpenReloaded1.Enabled = False
+            ToolStripSaveRealoaded1.Enabled = False
+            ToolStripSaveSkidrow1.Enabled = False
+            OpenEXEOriginalToolStripMenuItem.Enabled = False
+            OpenEXECrackedToolStripMenuItem.Enabled = False
+            SaveEXECrackedToolStripMenuItem.Enabled = True
+            ToolStripSaveRealoaded1.Enabled = False
 
-        ' Disable Save
-        RELOADEDToolStripMenuItemSave12.Enabled = False
-        RELOADEDToolStripMenuItemSave13.Enabled = False
-        RELOADEDToolStripMenuItemSave14.Enabled = False
+            ' Disable Save
+            RELOADEDToolStripMenuItemSave12.Enabled = False
+            RELOADEDToolStripMenuItemSave13.Enabled = False
+            RELOADEDToolStripMenuItemSave14.Enabled = False
 
-        ' Enable Settings 
-        GroupBoxCameraTye.Enabled = True
-        GroupBoxBlur.Enabled = True
-        GroupBoxReplay.Enabled = True
+            ' Enable Settings 
+            GroupBoxCameraTye.Enabled = True
+            GroupBoxBlur.Enabled = True
+            GroupBoxReplay.Enabled = True
 
-        ' Enable     NUMBER
-        NumericUpDownCameraAngel.Enabled = True
+            ' Enable     NUMBER
+            NumericUpDownCameraAngel.Enabled = True
 
-        ' Menu  Restore aktivieren
-        RestorePES2012CameraToolStripMenuItem.Enabled = True
-        BackupPES2012exeToolStripMenuItem.Enabled = True
+            ' Menu  Restore aktivieren
+            RestorePES2012CameraToolStripMenuItem.Enabled = True
+            BackupPES2012exeToolStripMenuItem.Enabled = True
 
-        ' The list must hold at least one item, or setting index 0 throws.
-        ListBoxBlurAUS.SelectedIndex = 0
+            ' The list must hold at least one item, or setting index 0 throws.
+            ListBoxBlurAUS.SelectedIndex = 0
 
-        lblLoadGame.Text = "pes2014 EXE (RELOADED Version) loaded ..."
+            lblLoadGame.Text = "pes2014 EXE (RELOADED Version) loaded ..."
         End If
 
     End Sub
