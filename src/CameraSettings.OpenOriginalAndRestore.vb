@@ -189,7 +189,6 @@ Partial Public Class CameraSettings
             For i As Integer = 0 To ListBoxCameras.Items.Count - 1
                 sw.WriteLine(ListBoxCameras.Items(i).ToString)
             Next
-            sw.Close()
         End Using
 
     End Sub
